@@ -1,0 +1,112 @@
+Imports System.ServiceModel
+Imports TaldaTix.Service
+
+Imports Newtonsoft.Json
+Imports RestSharp
+
+Imports System.Net.Http
+Imports System.Text
+Imports App.Support
+
+
+Namespace TaldaTix
+Partial Public Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+#Region "Put Tag To Masraf"
+
+    ''' <summary>
+    ''' Async Sub exceptions cannot be observed by the caller, so every failure is caught and shown
+    ''' inside this handler.
+    ''' </summary>
+    Private Async Sub BtPrjToTagClick(sender As Object, e As EventArgs)
+        Dim sb1 As New StringBuilder("")
+        MiscHelpers.ShowWaitCursor(Nothing)
+        BtPrjToTag.Invoke(Sub() StsBarYaz("Projeler Okunuyor."))
+
+        Try
+            Dim lstTag As New List(Of ExpenseModels.Tag)
+            ' Only rows with Taglendi=0 are sent. The cast relies on the table being the typed
+            ' dtPrjLst table.
+            Dim dr1 As ExpenseDataSet.dtPrjLstRow() = DirectCast(_projectListTable.Select("Taglendi=0"), ExpenseDataSet.dtPrjLstRow()) 'Kayıtlar tagli ise kayıt yok
+            ' With no untagged rows, the service is never called.
+            If dr1.Count = 0 Then
+                MiscHelpers.ResetCursor()
+                BtPrjToTag.Invoke(Sub() StsBarYaz("Taglen."))
+                Exit Sub
+            End If
+            For Each r In dr1
+                ' Each row becomes one tag, with KOD as the name and ACIKLAMA as the description.
+                lstTag.Add(New ExpenseModels.Tag With {.Name = r.KOD, .Description = r.ACIKLAMA})
+            Next
+
+            Dim strApiKey As String = ""
+            ' Invoke runs synchronously, so strApiKey is filled before the header is built.
+            txtApiKey.Invoke(Sub() strApiKey = txtApiKey.Text)
+
+            Dim options = New RestClientOptions With {.UserAgent = "randomUserAgent"}
+            Dim client = New RestClient(options)
+            Dim request = New RestRequest("https://api.frontapp.com/tags", Method.Get)
+
+            options.BaseUrl = New Uri("https://api.frontapp.com/tags")
+            request = New RestRequest() With {
+                .Method = Method.Post
+            }
+            request.AddHeader("accept", "application/json")
+            request.AddHeader("Authorization", strApiKey)
+            request.AddJsonBody(lstTag)
+
+            Dim response = Await client.ExecuteAsync(request)
+
+            ' Only status 200 counts as success. Any other code shows the full reply and skips the
+            ' reload.
+            If response.StatusCode <> 200 Then
+                sb1.Clear()
+                sb1.AppendLine("Tagleme Sırasında Hata Oluştu Servis mudahale edilmiş olabilir.")
+                sb1.AppendLine(response.StatusCode.ToString())
+                sb1.AppendLine(response.ResponseStatus.ToString())
+                sb1.AppendLine(response.StatusDescription)
+                sb1.AppendLine(response.Content)
+                BtPrjListele.Invoke(Sub() StsBarYaz(""))
+                MiscHelpers.ResetCursor()
+                MiscHelpers.ShowMessage(sb1.ToString)
+                Exit Sub
+            Else
+                ' A 200 with an empty body is reported as nothing tagged, and the list is not
+                ' reloaded.
+                If response.Content = "" Then
+                    BtPrjToTag.Invoke(Sub() StsBarYaz("Taglenecek Projelar Yok."))
+                    MiscHelpers.ResetCursor()
+                    MiscHelpers.ShowMessage("Taglenecek Projeler Okumadı.")
+                    Exit Sub
+                End If
+            End If
+
+            MiscHelpers.ShowMessage(response.Content, MsjBaslik)
+            BtPrjToTag.Invoke(Sub() StsBarYaz("Projeler Tag İşlemi Başarı ile gerçekleştirildi."))
+            MiscHelpers.ResetCursor()
+
+            BtPrjListele.Invoke(Sub() BtPrjListeleClick(Nothing, Nothing))
+        Catch ex As Exception
+            MiscHelpers.ResetCursor()
+            BtPrjToTag.Invoke(Sub() StsBarYaz("Tagleme Yapılmadı"))
+            sb1.Clear()
+            sb1.AppendLine(ex.Message)
+            If Not IsNothing(ex.InnerException) Then
+                sb1.AppendLine(ex.InnerException.ToString())
+            End If
+            Dim st As New StackTrace(ex, True)
+            ' Frame 0 is where the exception was thrown. The line number is 0 when no symbol file
+            ' is present.
+            sb1.AppendLine("Satır : " & st.GetFrame(0).GetFileLineNumber().ToString())
+            sb1.AppendLine(ex.StackTrace)
+            MiscHelpers.ShowMessage(sb1.ToString)
+        End Try
+
+    End Sub
+
+
+#End Region
+
+End Class
+End Namespace
