@@ -37,6 +37,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        '''<summary>
+        '''The expense web service's base address; each call's resource is relative to it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:5080/")> _
+        Public ReadOnly Property ServisAdresi() As String
+            Get
+                Return CType(Me("ServisAdresi"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -33,7 +33,7 @@ Public Class FrmListe
         For index = 0 To DgvListe.ColumnCount - 1
             toplamGenislik += DgvListe.Columns(index).Width
         Next
-        Dim EkranGenisligi = FrmAnaMain.Width
+        Dim EkranGenisligi = frmTaldaTix.Width
         ' Columns totalling 1200 on a 1000-wide main window give a width of 850.
         If toplamGenislik >= EkranGenisligi Then
             Me.Width = EkranGenisligi - 150

@@ -142,9 +142,9 @@ Partial Public Class FrmMain
             ' Closing reads this thread. If loading fails before this point, it is still Nothing,
             ' and the Try around it in Closing absorbs the resulting exception.
             If AppState.IsInitialized Then
-                _exportThread = New Threading.Thread(AddressOf IApiLinesUpdate)
+                _exportThread = New Threading.Thread(AddressOf AktarMandaToLogo)
             Else
-                _exportThread = New Threading.Thread(AddressOf LinesUpdate)
+                _exportThread = New Threading.Thread(AddressOf Aktar)
             End If
 
             Dim strVars = AppState.Settings.Oku(EncodedStrings.ReadString(5909))

@@ -134,7 +134,7 @@ Partial Public Class FrmMain
     Private Sub EditDetail(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BtDetayGoster.ButtonClick
 
         Dim Bekle As New FrmMasrafVeri
-        Bekle.TxtVeriDetay.Text = _expenseGridView.GetRowCellValue(_expenseGridView.FocusedRowHandle, "Item").ToString
+        Bekle.TxtVeriDetay.Text = _expenseGridView.GetRowCellValue(_expenseGridView.FocusedRowHandle, "VERI").ToString
         Bekle.TxtVeriDetay.Select(0, 0)
         Dim Sonuc As DialogResult = Bekle.ShowDialog(Me)
         ' ShowDialog does not dispose the form when it closes, so it is disposed here.

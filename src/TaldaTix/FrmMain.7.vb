@@ -9,7 +9,7 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
 
-    Private Async Sub BtEslemeGetir_Click(sender As Object, e As EventArgs)
+    Private Async Sub RunImportAsync()
         MiscHelpers.ShowWaitCursor(Nothing)
 
         Me.DdgvTmp.Invoke(Sub()
@@ -64,7 +64,7 @@ Partial Public Class FrmMain
             Dim HataSay As Integer = 0
             Dim l As Integer = 0
 
-            Options.BaseUrl = New Uri("Masraf/Liste")
+            Options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
             MyRequest = New RestRequest("Masraf/Liste", [Method].GET)
             MyRequest.Resource = "/kullanici/liste"
             MyRequest.Method = [Method].GET
@@ -153,7 +153,7 @@ Partial Public Class FrmMain
                 Dim minx As Integer
                 Dim maxx As Integer
                 If Me.TxtReportId.Text = "" Then
-                    Options.BaseUrl = New Uri("Masraf/Liste")
+                    Options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
                     Dim x = "Masraf/Liste"
                     MyRequest = New RestRequest(x, [Method].GET)
                     ' The CURRENT_USER row reads the caller's own reports. Any other row uses
@@ -226,7 +226,7 @@ Partial Public Class FrmMain
 
                 ' One request is reused for all reports of this mapped row. Only Resource changes
                 ' inside the loop, so the headers are added once here.
-                Options.BaseUrl = New Uri("Masraf/Liste")
+                Options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
                 MyRequest = New RestRequest("Masraf/Liste", [Method].GET)
                 MyRequest.Method = [Method].GET
 
@@ -243,7 +243,7 @@ Partial Public Class FrmMain
                     rapor = RaporJson.reports(l)
                     Try
 
-                        MyRequest.Resource = "https://core.efficientbless.com/19/documents/reports/" + RaporJson.reports(l).ToString
+                        MyRequest.Resource = "/19/documents/reports/" + RaporJson.reports(l).ToString
 
                         MyResponce = Await MyClient.GetAsync(MyRequest)
                         If MyResponce.StatusCode <> System.Net.HttpStatusCode.OK Then
@@ -490,7 +490,7 @@ Partial Public Class FrmMain
 
             _expenseTable.DefaultView.Sort = "receiptId,id"
             Me.DdgvTmp.Invoke(Sub()
-                                  DdgvTmp.DataSource = DCtmp
+                                  DdgvTmp.DataSource = _expenseTable
                               End Sub)
 
             Me.lbSatSay.Invoke(Sub()

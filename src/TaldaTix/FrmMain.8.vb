@@ -8,7 +8,7 @@ Namespace TaldaTix
     Partial Public Class FrmMain
         Inherits Form
 
-        Private Async Sub TabEslemeler_SelectedIndexChanged(sender As Object, e As EventArgs)
+        Private Async Sub TagOku()
 
             MiscHelpers.ShowWaitCursor(Nothing)
             BtPrjListele.Invoke(New CompletionHandler(AddressOf PrepareProjectListButton))
@@ -31,7 +31,7 @@ Namespace TaldaTix
             Try
                 Dim TagLst As New ExpenseModels.TagLst
 
-                options.BaseUrl = New Uri("/Eb/AcikProjeler")
+                options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
                 request = New RestRequest("/Eb/AcikProjeler", Method.Get) With {.Method = Method.Get}
                 request.AddHeader("accept", "application/json")
                 request.AddHeader("ApiKey", sExp)
@@ -99,8 +99,8 @@ Namespace TaldaTix
                 _projectListTable = New ExpenseDataSet.dtPrjLstDataTable
                 For Each rw In dt
                     ' Keeps only codes the service does not already list; the match is exact
-                    ' string equality on ProjeKodu.
-                    If IsNothing(TagLst.tags.Find(Function(p) p.ProjeKodu = rw.KOD)) Then
+                    ' string equality on the tag name.
+                    If IsNothing(TagLst.tags.Find(Function(p) p.Name = rw.KOD)) Then
                         Dim rn = _projectListTable.NewdtPrjLstRow
                         ' Rows start unselected; the user ticks the ones to send.
                         rn.SEC = False

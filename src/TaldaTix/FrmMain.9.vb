@@ -19,17 +19,17 @@ Partial Public Class FrmMain
     ''' Async Sub exceptions cannot be observed by the caller, so every failure is caught and shown
     ''' inside this handler.
     ''' </summary>
-    Private Async Sub BtPrjToTagClick(sender As Object, e As EventArgs)
+    Private Async Sub RefreshLoop()
         Dim sb1 As New StringBuilder("")
         MiscHelpers.ShowWaitCursor(Nothing)
         BtPrjToTag.Invoke(Sub() StsBarYaz("Projeler Okunuyor."))
 
         Try
             Dim lstTag As New List(Of ExpenseModels.Tag)
-            ' Only rows with Taglendi=0 are sent. The cast relies on the table being the typed
-            ' dtPrjLst table.
-            Dim dr1 As ExpenseDataSet.dtPrjLstRow() = DirectCast(_projectListTable.Select("Taglendi=0"), ExpenseDataSet.dtPrjLstRow()) 'Kayıtlar tagli ise kayıt yok
-            ' With no untagged rows, the service is never called.
+            ' Only the ticked rows are sent. The cast relies on the table being the typed dtPrjLst
+            ' table.
+            Dim dr1 As ExpenseDataSet.dtPrjLstRow() = DirectCast(_projectListTable.Select("SEC=True"), ExpenseDataSet.dtPrjLstRow())
+            ' With no ticked rows, the service is never called.
             If dr1.Count = 0 Then
                 MiscHelpers.ResetCursor()
                 BtPrjToTag.Invoke(Sub() StsBarYaz("Taglen."))
@@ -46,10 +46,10 @@ Partial Public Class FrmMain
 
             Dim options = New RestClientOptions With {.UserAgent = "randomUserAgent"}
             Dim client = New RestClient(options)
-            Dim request = New RestRequest("https://api.frontapp.com/tags", Method.Get)
+            Dim request = New RestRequest("/tags", Method.Get)
 
-            options.BaseUrl = New Uri("https://api.frontapp.com/tags")
-            request = New RestRequest() With {
+            options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
+            request = New RestRequest("/tags") With {
                 .Method = Method.Post
             }
             request.AddHeader("accept", "application/json")
@@ -69,7 +69,7 @@ Partial Public Class FrmMain
                 sb1.AppendLine(response.Content)
                 BtPrjListele.Invoke(Sub() StsBarYaz(""))
                 MiscHelpers.ResetCursor()
-                MiscHelpers.ShowMessage(sb1.ToString)
+                MiscHelpers.ShowMessage(sb1.ToString, LOG_HATA)
                 Exit Sub
             Else
                 ' A 200 with an empty body is reported as nothing tagged, and the list is not
@@ -77,7 +77,7 @@ Partial Public Class FrmMain
                 If response.Content = "" Then
                     BtPrjToTag.Invoke(Sub() StsBarYaz("Taglenecek Projelar Yok."))
                     MiscHelpers.ResetCursor()
-                    MiscHelpers.ShowMessage("Taglenecek Projeler Okumadı.")
+                    MiscHelpers.ShowMessage("Taglenecek Projeler Okumadı.", LOG_HATA)
                     Exit Sub
                 End If
             End If
@@ -86,7 +86,7 @@ Partial Public Class FrmMain
             BtPrjToTag.Invoke(Sub() StsBarYaz("Projeler Tag İşlemi Başarı ile gerçekleştirildi."))
             MiscHelpers.ResetCursor()
 
-            BtPrjListele.Invoke(Sub() BtPrjListeleClick(Nothing, Nothing))
+            BtPrjListele.Invoke(Sub() StartTagThread(Nothing, Nothing))
         Catch ex As Exception
             MiscHelpers.ResetCursor()
             BtPrjToTag.Invoke(Sub() StsBarYaz("Tagleme Yapılmadı"))
@@ -100,7 +100,7 @@ Partial Public Class FrmMain
             ' is present.
             sb1.AppendLine("Satır : " & st.GetFrame(0).GetFileLineNumber().ToString())
             sb1.AppendLine(ex.StackTrace)
-            MiscHelpers.ShowMessage(sb1.ToString)
+            MiscHelpers.ShowMessage(sb1.ToString, LOG_HATA)
         End Try
 
     End Sub

@@ -114,7 +114,7 @@ Module InvoiceExporter
                 Next
                 ' New() must run before any field is set, so that this header starts from an empty
                 ' record.
-                d.New()
+                d.[New]()
                 d.DataFields.FieldByName(EncodedStrings.ReadString(10663)).Value = headers(n).Title
                 d.DataFields.FieldByName(EncodedStrings.ReadString(10768)).Value = headers(n).Address
                 d.DataFields.FieldByName(EncodedStrings.ReadString(10687)).Value = headers(n).CreatedAt
@@ -363,15 +363,15 @@ Module InvoiceExporter
         Next
     End Sub
     Public Structure ConnectionSettings
-        Dim Server As String
-        Dim Database As String
-        Dim Port As Integer
-        Dim UserName As String
-        Dim Password As String
-        Dim CompanyName As String
-        Dim Timeout As Integer
-        Dim LicenseKey As String
-        Dim AppName As String
+        Dim serverPart As String
+        Dim databasePart As String
+        Dim portPart As Integer
+        Dim userPart As String
+        Dim passwordPart As String
+        Dim ownerPart As String
+        Dim extraPart1 As Integer
+        Dim extraPart2 As String
+        Dim versionPart As String
     End Structure
 End Module
 End Namespace

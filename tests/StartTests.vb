@@ -1,0 +1,18 @@
+Public Class StartTests
+    Inherits UiTest
+
+    <Fact>
+    Public Sub ProgramStartShowsTheLoginWindow()
+        Dim app As New Global.My.MyApplication
+        Dim runner As New Threading.Thread(Sub() app.Run({}))
+        runner.Start()
+        Dim login As Form = Nothing
+        Assert.True(WaitFor(Function()
+                                login = Application.OpenForms.OfType(Of TaldaTix.FrmGiris).FirstOrDefault()
+                                Return login IsNot Nothing AndAlso login.Visible
+                            End Function))
+        Assert.Equal("Masraf To Logo Giriş, " & GetType(TaldaTix.FrmGiris).Assembly.GetName().Version.ToString, login.Text)
+        login.Invoke(New MethodInvoker(AddressOf login.Close))
+        Assert.True(runner.Join(5000))
+    End Sub
+End Class
