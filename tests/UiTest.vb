@@ -42,7 +42,8 @@ Public MustInherit Class UiTest
                 f.BeginInvoke(New MethodInvoker(Sub() If button Is Nothing Then f.Close() Else button.PerformClick()))
             ElseIf _dialogs.ContainsKey(f.GetType()) Then
                 _handled.Add(f)
-                _dialogs(f.GetType())(f)
+                Dim answer = _dialogs(f.GetType())
+                f.BeginInvoke(New MethodInvoker(Sub() answer(f)))
             End If
         Next
     End Sub

@@ -39,6 +39,8 @@ Public Class FrmGiris
                 ' "LS" is written encoded (see BtGiris_Click), so it must be decoded after
                 ' loading. Decoding it twice would corrupt it.
                 TxtLSifre.Text = MiscHelpers.DecodeText(TxtLSifre.Text)
+                ' The restored fields sign in quietly; errors go to the status label.
+                LoginIlemleri(False)
             End If
 
         Catch ex As Exception

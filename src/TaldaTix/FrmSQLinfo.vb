@@ -15,11 +15,11 @@ Public Class FrmSQLinfo
         InvoiceExporter.Settings.serverPart = TxtSunucu.Text
         InvoiceExporter.Settings.databasePart = TxtVT.Text
         ' Values are stored before the connection test, so they are kept even if the test fails.
-        ' Only the stored password is encoded.
-        Call AppState.Settings.Yaz("kullanici adini kaydet", InvoiceExporter.Settings.userPart)
-        Call AppState.Settings.Yaz("sifre kaydet", MiscHelpers.EncodeText(InvoiceExporter.Settings.passwordPart))
-        Call AppState.Settings.Yaz("sunucu kaydet", InvoiceExporter.Settings.serverPart)
-        Call AppState.Settings.Yaz("veritabani kaydet", InvoiceExporter.Settings.databasePart)
+        ' Only the stored password is encoded. FrmGiris_Load reads them back under these keys.
+        Call AppState.Settings.Yaz("DBKullanici", InvoiceExporter.Settings.userPart)
+        Call AppState.Settings.Yaz("DBSifre", MiscHelpers.EncodeText(InvoiceExporter.Settings.passwordPart))
+        Call AppState.Settings.Yaz("DBServer", InvoiceExporter.Settings.serverPart)
+        Call AppState.Settings.Yaz("DBName", InvoiceExporter.Settings.databasePart)
         Try
             ' The query builder is shared, so clearing it keeps earlier query text out of the
             ' test.
