@@ -38,12 +38,20 @@ Public MustInherit Class UiTest
                 SyncLock Messages
                     Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 End SyncLock
-                Dim button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = Answer)
-                f.BeginInvoke(New MethodInvoker(Sub() If button Is Nothing Then f.Close() Else button.PerformClick()))
+                Dim result = Answer
+                f.BeginInvoke(New MethodInvoker(Sub() If result = DialogResult.None Then f.Close() Else f.DialogResult = result))
             ElseIf _dialogs.ContainsKey(f.GetType()) Then
                 _handled.Add(f)
+                AddHandler f.VisibleChanged, Sub() _handled.Remove(f)
                 Dim answer = _dialogs(f.GetType())
-                f.BeginInvoke(New MethodInvoker(Sub() answer(f)))
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        answer(f)
+                                                    Catch ex As Exception
+                                                        Messages.Add("Dialog handler failed: " & ex.ToString)
+                                                        f.Close()
+                                                    End Try
+                                                End Sub))
             End If
         Next
     End Sub
