@@ -317,11 +317,13 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' Each Invoke runs on the label's UI thread and blocks until it finishes, so the four steps
-    ''' run in order.
+    ''' run in order. The label starts hidden, with no handle, so the first step goes through the
+    ''' form: under Mono an Invoke on a control with no handle runs on the calling thread and would
+    ''' give the label a handle on this worker thread.
     ''' </summary>
     Private Sub UpdateProgressLabel(ByVal sDesc As String)
 
-        lbPBYaz.Invoke(New CompletionHandler(AddressOf ShowBusyLabel))
+        Me.Invoke(New CompletionHandler(AddressOf ShowBusyLabel))
         Dim eTmp As Object = lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelText))
         lbPBYaz.Invoke(New CompletionHandler(Sub() lbPBYaz.Text = sDesc))
         Dim eTmp2 As Object = lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelState))

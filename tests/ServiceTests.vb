@@ -1,0 +1,132 @@
+Imports System.Reflection
+Imports App.Support
+Imports Services
+Imports TaldaTix
+
+''' <summary>
+''' The jobs behind the licence and expense web services, against their stand-ins.
+''' </summary>
+Public Class ServiceTests
+    Inherits MainWindowTest
+
+    Private ReadOnly _servers As New List(Of HttpStub)
+    Private _expenses As ExpenseService
+
+    Private Sub StartLicence()
+        _servers.Add(New LicenceService("http://localhost:5081/"))
+        _servers.Last.Start()
+    End Sub
+
+    Private Sub StartExpenses()
+        Dim data = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "expenses.json"), data, True)
+        _expenses = New ExpenseService("http://localhost:5080/", data)
+        _servers.Add(_expenses)
+        _expenses.Start()
+    End Sub
+
+    Private Sub Run(name As String)
+        Dim worker As New Threading.Thread(Sub() Invoke(Main, name))
+        worker.Start()
+    End Sub
+
+    Private Function WaitForMessage(text As String, Optional from As Integer = 0) As Boolean
+        Return WaitFor(Function() Messages.Skip(from).Any(Function(m) m.Contains(text)))
+    End Function
+
+    <Fact>
+    Public Sub OkuIsRefusedByTheLicenceService()
+        StartLicence()
+        Main.txtApiKey.Text = "KEY-1"
+        Main.BtOku.PerformClick()
+        Assert.True(WaitForMessage(EncodedStrings.ReadString(9163)))
+        Assert.True(Main.BtOku.Visible)
+        Assert.False(Main.pbIslem.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub OkuWithNoLicenceServiceShowsTheError()
+        Dim before = MessageCount()
+        Main.BtOku.PerformClick()
+        Assert.True(WaitFor(Function() MessageCount() > before))
+        Assert.True(Main.BtOku.Visible)
+        Assert.False(Main.pbIslem.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub KeyListComesWithoutAKey()
+        StartLicence()
+        Main.txtApiKey.Text = "KEY-1"
+        Dim rows = -1
+        OnDialog(Of FrmListe)(Sub(f)
+                                  rows = f.DgvListe.RowCount
+                                  f.Close()
+                              End Sub)
+        Invoke(Main, "LoadApiKey", Main.BtMTLLst, EventArgs.Empty)
+        Assert.Equal(0, rows)
+        Assert.Equal("KEY-1", Main.txtApiKey.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ImportReadsTheUsersThenEndsAtTheConnection()
+        StartExpenses()
+        Main.txtApiKey.Text = "KEY-1"
+        Main.DgvEsleme.Rows.Add("12", "1", "", "1", "", "0", "", "0", "", "KS", "", "", "", "SRV", "ADET", "", "LOGODB", "")
+        Dim before = MessageCount()
+        Run("RunImportAsync")
+        Assert.True(WaitForMessage("Rapor:", before))
+        Assert.Contains("initialization string", Messages(before))
+        Assert.True(WaitFor(Function() Main.BtOku.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub ImportWithAnUnknownKeyCannotReadTheList()
+        StartExpenses()
+        Main.txtApiKey.Text = "KEY-X"
+        Dim t0 = Now
+        Run("RunImportAsync")
+        WaitFor(Function() Messages.Any(Function(m) m.Contains("Liste Alınamadı")), 60000)
+        IO.File.WriteAllText("/tmp/msgs.txt", (Now - t0).TotalSeconds.ToString & " " & Main.lbPBYaz.Text & Main.BtOku.Enabled)
+        Assert.Contains("Unauthorized", Messages.Last())
+        Assert.True(WaitFor(Function() Main.BtOku.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub ProjectListReadsTheOpenProjectsThenEndsAtTheConnection()
+        StartExpenses()
+        Main.txtApiKey.Text = "KEY-1"
+        Invoke(Main, "StartTagThread", Main.BtPrjListele, EventArgs.Empty)
+        Assert.True(WaitForMessage("initialization string"))
+        Assert.True(WaitFor(Function() Main.BtPrjListele.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub TagPushPostsTheTickedProjects()
+        StartExpenses()
+        Main.txtApiKey.Text = "KEY-1"
+        Dim projects = CType(GetType(FrmMain).GetField("_projectListTable", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main), ExpenseDataSet.dtPrjLstDataTable)
+        projects.AdddtPrjLstRow(True, "P-100", "Yeni proje")
+        projects.AdddtPrjLstRow(False, "P-200", "Seçilmedi")
+        Invoke(Main, "StartRefreshThread", Main.BtPrjToTag, EventArgs.Empty)
+        Assert.True(WaitForMessage("success"))
+        Assert.True(WaitForMessage("initialization string"))
+        Assert.True(WaitFor(Function() Main.BtPrjListele.Enabled))
+        Assert.Equal({"P-001", "P-100"}, _expenses.Tags.Select(Function(t) CStr(t("Name"))))
+    End Sub
+
+    <Fact>
+    Public Sub TagPushWithNothingTickedPostsNothing()
+        StartExpenses()
+        Main.txtApiKey.Text = "KEY-1"
+        Invoke(Main, "StartRefreshThread", Main.BtPrjToTag, EventArgs.Empty)
+        Assert.True(WaitFor(Function() Main.lbPBYaz.Text = "Taglen."))
+        Assert.Single(_expenses.Tags)
+    End Sub
+
+    Public Overrides Sub Dispose()
+        For Each server In _servers
+            server.Stop()
+        Next
+        MyBase.Dispose()
+    End Sub
+End Class
