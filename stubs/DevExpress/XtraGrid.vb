@@ -370,3 +370,11 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 End Namespace
+
+Namespace DevExpress.Utils.Menu
+    ''' <summary>
+    ''' Holds the namespace that FrmMain imports; nothing in it is called.
+    ''' </summary>
+    Public Class DXPopupMenu
+    End Class
+End Namespace
