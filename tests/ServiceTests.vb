@@ -38,8 +38,9 @@ Public Class ServiceTests
     Public Sub OkuIsRefusedByTheLicenceService()
         StartLicence()
         Main.txtApiKey.Text = "KEY-1"
+        Dim before = MessageCount()
         Main.BtOku.PerformClick()
-        Assert.True(WaitForMessage(EncodedStrings.ReadString(9163)))
+        Assert.Equal({EncodedStrings.ReadString(9163)}, Messages.Skip(before))
         Assert.True(Main.BtOku.Visible)
         Assert.False(Main.pbIslem.Visible)
     End Sub
@@ -95,8 +96,9 @@ Public Class ServiceTests
     Public Sub ProjectListReadsTheOpenProjectsThenEndsAtTheConnection()
         StartExpenses()
         Main.txtApiKey.Text = "KEY-1"
+        Dim before = MessageCount()
         Invoke(Main, "StartTagThread", Main.BtPrjListele, EventArgs.Empty)
-        Assert.True(WaitForMessage("initialization string"))
+        Assert.True(WaitForMessage("initialization string", before))
         Assert.True(WaitFor(Function() Main.BtPrjListele.Enabled))
     End Sub
 
@@ -108,8 +110,9 @@ Public Class ServiceTests
         projects.AdddtPrjLstRow(True, "P-100", "Yeni proje")
         projects.AdddtPrjLstRow(False, "P-200", "Seçilmedi")
         Invoke(Main, "StartRefreshThread", Main.BtPrjToTag, EventArgs.Empty)
-        Assert.True(WaitForMessage("success"))
-        Assert.True(WaitForMessage("initialization string"))
+        Dim before = MessageCount()
+        Assert.True(WaitForMessage("success", before))
+        Assert.True(WaitForMessage("initialization string", before))
         Assert.True(WaitFor(Function() Main.BtPrjListele.Enabled))
         Assert.Equal({"P-001", "P-100"}, _expenses.Tags.Select(Function(t) CStr(t("Name"))))
     End Sub

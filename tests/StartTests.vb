@@ -7,11 +7,11 @@ Public Class StartTests
         Dim runner As New Threading.Thread(Sub() app.Run({}))
         runner.Start()
         Dim login As Form = Nothing
+        Dim title = "Masraf To Logo Giriş, " & GetType(TaldaTix.FrmGiris).Assembly.GetName().Version.ToString
         Assert.True(WaitFor(Function()
                                 login = Application.OpenForms.OfType(Of TaldaTix.FrmGiris).FirstOrDefault()
-                                Return login IsNot Nothing AndAlso login.Visible
+                                Return login IsNot Nothing AndAlso login.Visible AndAlso login.Text = title
                             End Function))
-        Assert.Equal("Masraf To Logo Giriş, " & GetType(TaldaTix.FrmGiris).Assembly.GetName().Version.ToString, login.Text)
         login.Invoke(New MethodInvoker(AddressOf login.Close))
         Assert.True(runner.Join(5000))
     End Sub

@@ -51,8 +51,9 @@ Public Class TransferTests
     Public Sub InSqlModeTheFileWriteEndsAtItsHiddenEncoding()
         AppState.IsInitialized = True
         AddExpense(7).SEC = True
+        Dim before = MessageCount()
         ClickAktar()
-        Assert.Contains(Messages, Function(m) m.Contains(EncodedStrings.ReadString(15399)))
+        Assert.Contains(EncodedStrings.ReadString(15399), Messages(before))
         Assert.Equal("", Journal())
     End Sub
 End Class

@@ -266,7 +266,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property ViewCollection As New List(Of DevExpress.XtraGrid.Views.Base.BaseView)
 
         Public Sub New()
-            DoubleBuffered = True
             ResizeRedraw = True
             AutoScroll = True
             BackColor = SystemColors.Window
