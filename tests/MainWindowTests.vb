@@ -73,13 +73,12 @@ Public Class MainWindowTests
             OnDialog(Of FrmListe)(Sub(f)
                                       f.TxtAra.Text = "cı"
                                       f.BtARA.PerformClick()
-                                      found = f.DgvListe.RowCount
+                                      found = If(f.DgvListe.Columns(0).Visible, -1, f.DgvListe.RowCount)
                                       f.DgvListe.CurrentCell = f.DgvListe.Rows(1).Cells(1)
                                       pick(f)
                                   End Sub)
             AppState.Fields = Nothing
             MiscHelpers.ShowDataTableDialog("Liste", list.Copy(), True, Main)
-            IO.File.WriteAllText("/tmp/msgs.txt", String.Join(vbLf, Messages))
             Assert.Equal(2, found)
             Assert.True(AppState.ListLoaded)
             Assert.Equal({"32" & k, "Satıcılar"}, AppState.Fields)
@@ -117,6 +116,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MappingPickerNeedsItsCodeAndEndsAtTheConnection()
         Dim row = Main.DgvEsleme.Rows(Main.DgvEsleme.Rows.Add())
+        row.Cells(16).Value = "ESKIDB"
         Dim before = MessageCount()
         Invoke(Main, "OnEslemeCellContentClick", Main.DgvEsleme, New DataGridViewCellEventArgs(2, 0))
         Assert.Equal({EncodedStrings.ReadString(5919)}, Messages.Skip(before))
@@ -124,5 +124,6 @@ Public Class MainWindowTests
         Invoke(Main, "OnEslemeCellContentClick", Main.DgvEsleme, New DataGridViewCellEventArgs(2, 0))
         Assert.Contains("initialization string", Messages.Last())
         Assert.False(AppState.ListLoaded)
+        Assert.Equal("", row.Cells(16).Value)
     End Sub
 End Class

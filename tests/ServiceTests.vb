@@ -84,12 +84,17 @@ Public Class ServiceTests
     Public Sub ImportWithAnUnknownKeyCannotReadTheList()
         StartExpenses()
         Main.txtApiKey.Text = "KEY-X"
-        Dim t0 = Now
         Run("RunImportAsync")
         WaitFor(Function() Messages.Any(Function(m) m.Contains("Liste Alınamadı")), 60000)
-        IO.File.WriteAllText("/tmp/msgs.txt", (Now - t0).TotalSeconds.ToString & " " & Main.lbPBYaz.Text & Main.BtOku.Enabled)
         Assert.Contains("Unauthorized", Messages.Last())
         Assert.True(WaitFor(Function() Main.BtOku.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub AReplyThatIsNoJsonIsShownAndTheReadGoesOn()
+        Dim users = Newtonsoft.Json.JsonConvert.DeserializeObject(Of ExpenseModels.KullaniciListesi)("<html>", AppState.ErrorSerializerSettings)
+        Assert.Null(users)
+        Assert.Contains(Messages, Function(m) m.StartsWith(EncodedStrings.ReadString(37028)))
     End Sub
 
     <Fact>

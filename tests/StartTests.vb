@@ -1,3 +1,5 @@
+Imports App.Support
+
 Public Class StartTests
     Inherits UiTest
 
@@ -14,5 +16,14 @@ Public Class StartTests
                             End Function))
         login.Invoke(New MethodInvoker(AddressOf login.Close))
         Assert.True(runner.Join(5000))
+    End Sub
+
+    <Fact>
+    Public Sub ASecondSettingsObjectWorksOnTheSameFile()
+        Dim path = AppState.Settings.GetConfigFileLocation()
+        Dim again As New TaldaTix.Ayarlar
+        again.Yaz("Deneme", "1")
+        Assert.Equal(path, again.GetConfigFileLocation())
+        Assert.Equal("1", AppState.Settings.Oku("Deneme"))
     End Sub
 End Class

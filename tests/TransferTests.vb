@@ -48,6 +48,14 @@ Public Class TransferTests
     End Sub
 
     <Fact>
+    Public Sub TheFileExportLeavesTheGivenAmountsAsTheyWere()
+        Dim headers = {New ReportHeader With {.Title = 7, .Items = {New ReportItem With {.Discount = 100, .Quantity = 20}}}}
+        Record.Exception(Sub() ReportUtilities.WriteReport(headers, IO.Path.GetTempFileName()))
+        Record.Exception(Sub() ReportUtilities.WriteReport(headers, IO.Path.GetTempFileName()))
+        Assert.Equal(100.0, headers(0).Items(0).Discount)
+    End Sub
+
+    <Fact>
     Public Sub InSqlModeTheFileWriteEndsAtItsHiddenEncoding()
         AppState.IsInitialized = True
         AddExpense(7).SEC = True

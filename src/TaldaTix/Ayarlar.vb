@@ -6,12 +6,14 @@ Namespace TaldaTix
     Public Class Ayarlar
 
         Public Sub New()
-            Dim dir As New System.IO.DirectoryInfo(AppState.BaseDirectory)
-
-            If Not dir.Exists Then dir.Create()
             ' From here on BaseDirectory holds the full file path rather than the folder, and
-            ' every other member loads and saves that path.
-            AppState.BaseDirectory &= "\TaldaTix.xml"
+            ' every other member loads and saves that path. A later instance finds it set.
+            If Not AppState.BaseDirectory.EndsWith("\TaldaTix.xml") Then
+                Dim dir As New System.IO.DirectoryInfo(AppState.BaseDirectory)
+
+                If Not dir.Exists Then dir.Create()
+                AppState.BaseDirectory &= "\TaldaTix.xml"
+            End If
 
             Ilk_oluştur()
         End Sub
@@ -87,7 +89,7 @@ Namespace TaldaTix
                         ENode = XMLDoc.DocumentElement.SelectSingleNode("/configuration")
                         'add
                         ENode.AppendChild(XMLDoc.CreateElement("veriler"))
-                        ENode = XMLDoc.DocumentElement.SelectSingleNode("/veriler")
+                        ENode = XMLDoc.DocumentElement.SelectSingleNode("/configuration/veriler")
                         'add item
                         ENode.AppendChild(nNode)
                     Catch ex As Exception
@@ -139,7 +141,7 @@ Namespace TaldaTix
                         ENode = XMLDoc.DocumentElement.SelectSingleNode("/configuration")
                         'add
                         ENode.AppendChild(XMLDoc.CreateElement("veriler"))
-                        ENode = XMLDoc.DocumentElement.SelectSingleNode("/veriler")
+                        ENode = XMLDoc.DocumentElement.SelectSingleNode("/configuration/veriler")
                         'add item
                         ENode.AppendChild(nNode)
                     Catch ex As Exception

@@ -105,7 +105,7 @@ Public Class FrmGiris
             End If
 
         Catch ex As Exception
-
+            MiscHelpers.ShowMessage(ex.Message, lnsTitBslk)
         End Try
 
     End Sub
@@ -164,6 +164,11 @@ Public Class FrmGiris
 
         Catch ex As Exception
             MiscHelpers.ResetCursor()
+            If hts = True Then
+                MiscHelpers.ShowMessage("Hata : " & ex.Message, lnsTitBslk)
+            Else
+                lbDurum.Text = ex.Message
+            End If
         End Try
 
         MiscHelpers.ResetCursor()
@@ -284,6 +289,7 @@ Public Class FrmGiris
                     End If
 
                 Catch ex As Exception
+                    MiscHelpers.ResetCursor()
                     MiscHelpers.ShowMessage(InvoiceExporter.UnityApp.GetLastError & " - " & InvoiceExporter.UnityApp.GetLastErrorString, lnsTitBslk)
                     Exit Sub
                 End Try
@@ -403,6 +409,7 @@ Public Class FrmGiris
             Close()
 
         Catch ex As Exception
+            MiscHelpers.ResetCursor()
             StrK.Clear()
             StrK = StrK.AppendLine(ex.Message)
             If Not IsNothing(ex.InnerException) Then
@@ -421,8 +428,10 @@ Public Class FrmGiris
                         BtEvet.Enabled = False
                         LlbLOyol.Text = "Kayıt yeriniz bulunamadı kayıt yerini yoktur, temizdir."
                     End Try
+                    Exit Sub
                 End If
             End If
+            MiscHelpers.ShowMessage(StrK.ToString, lnsTitBslk)
             Exit Sub
         End Try
 

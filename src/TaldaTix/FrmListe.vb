@@ -109,7 +109,13 @@ Public Class FrmListe
         For Each dr As DataRow In filteredRows
             dtresCopy.ImportRow(dr)
         Next
+        ' Rebinding makes the columns anew, so the ones hidden in Load are hidden again.
+        Dim gizli = DgvListe.Columns.Cast(Of DataGridViewColumn).Where(Function(c) Not c.Visible).Select(Function(c) c.Index).ToList
         DgvListe.DataSource = dtresCopy
+        For Each Si As Integer In gizli
+            DgvListe.Columns(Si).Visible = False
+        Next
+        lbKaySay.Text = "KAYIT SAYISI:" & dtresCopy.Rows.Count.ToString("#,##0")
         DgvListe.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
         MiscHelpers.ResetCursor()
     End Sub

@@ -128,7 +128,7 @@ Partial Public Class FrmMain
                 Dim varss5 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5777), "")
                 Dim varss6 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5798), "")
                 Dim varss7 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5829), "")
-                Talep = True : Iade = True : Proje = True
+                Talep = True : Iade = True : Ofis = True : Proje = True
             End If
 
             ' Adds any of the four required keys the stored table lacked, so each always has a row

@@ -50,7 +50,7 @@ Partial Public Class FrmMain
 
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(1).Value = ""
-                                DgvEsleme.Rows(rowIndex).Cells(13).Value = ""
+                                DgvEsleme.Rows(rowIndex).Cells(16).Value = ""
                             End If
 
                         End If

@@ -188,6 +188,8 @@ Partial Public Class FrmMain
 
         Catch ex As Exception
             MiscHelpers.ResetCursor()
+            ' A failed save leaves no parameters behind for the next one.
+            AppState.Command.Parameters.Clear()
             Dim sbErr As New StringBuilder("")
             sbErr.Clear()
             sbErr.AppendLine(ex.Message)
@@ -269,12 +271,12 @@ Partial Public Class FrmMain
             respStream = resp.GetResponseStream()
             sResultStr = New StreamReader(respStream).ReadToEnd()
             respStream.Close()
-            resp.Close()
 
             ' GetResponse throws for error statuses, so reaching this line records OK whatever
-            ' success code the server sent.
+            ' success code the server sent. The description is read before the response closes.
             _lastHttpStatus = HttpStatusCode.OK
             _lastResponseText = DirectCast(resp, HttpWebResponse).StatusDescription
+            resp.Close()
             sResult = sResultStr
 
 
@@ -287,6 +289,7 @@ Partial Public Class FrmMain
                 sResult = sResultStr
                 _lastHttpStatus = DirectCast(ex.Response, HttpWebResponse).StatusCode
                 _lastResponseText = DirectCast(ex.Response, HttpWebResponse).StatusDescription
+                ex.Response.Close()
 
             Else
                 ' Without a response (DNS failure, timeout), ExpectationFailed marks the failure
@@ -298,6 +301,8 @@ Partial Public Class FrmMain
 
 
         Catch ex As Exception
+            ' No answer came, so the failure is marked as for a request with no response.
+            _lastHttpStatus = HttpStatusCode.ExpectationFailed
             MiscHelpers.ResetCursor()
             sLogLoc.Clear()
             sLogLoc.AppendLine(ex.Message)

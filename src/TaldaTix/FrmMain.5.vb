@@ -41,8 +41,8 @@ Partial Public Class FrmMain
 #Region "fonk"
 
     ''' <summary>
-    ''' Returns 0 both when the lookup finds no row and when any step throws, so callers cannot tell
-    ''' the two apart.
+    ''' Returns 0 both when the lookup finds no row and when any step throws. A failure is shown,
+    ''' and the shared reader is closed so that later queries can run.
     ''' </summary>
     Private Function GetTotalForDate(ByVal ExtkivreId As Integer, ByVal _Tarih As Date) As Double
         Dim BrmFiinal As Double = 0
@@ -88,6 +88,8 @@ Partial Public Class FrmMain
 
         Catch ex As Exception
             BrmFiinal = 0
+            If Not IsNothing(AppState.Reader) Then AppState.Reader.Close()
+            MiscHelpers.ShowMessage(ex.Message, EncodedStrings.ReadString(2286))
 
         End Try
 

@@ -124,7 +124,7 @@ Partial Public Class FrmMain
 
     Private Sub ValidateFocusedCell(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles _expenseGridView.ShowingEditor
         ' The colBelgeNo editor opens only while the row's colDurum value is "Yeni".
-        If _expenseGridView.FocusedColumn.FieldName = "colBelgeNo" Then
+        If _expenseGridView.FocusedColumn.Name = "colBelgeNo" Then
             If CStr(_expenseGridView.GetRowCellValue(_expenseGridView.FocusedRowHandle, colDurum)) <> "Yeni" Then
                 e.Cancel = True
             End If

@@ -291,8 +291,9 @@ Partial Public Class FrmMain
 
                             ' Only when a report id is typed in, expenses of other subcompanies
                             ' are skipped. The subcompany id is compared to mapping cell 0 as an
-                            ' integer. In list mode every expense of the report is kept.
-                            If (subComId <> CInt(DgvEsleme.Rows(i).Cells(0).Value)) And TxtReportId.Text <> "" Then
+                            ' integer. In list mode every expense of the report is kept, and cell 0
+                            ' is not read as a number.
+                            If TxtReportId.Text <> "" AndAlso subComId <> CInt(DgvEsleme.Rows(i).Cells(0).Value) Then
                                 Continue For
                             End If
 
@@ -326,7 +327,8 @@ Partial Public Class FrmMain
                             ' The date text is read as four year digits, then two month digits,
                             ' then two day digits, all 1-based in Mid. A short or non-numeric
                             ' value gives 0 from Val. The DateTime constructor then throws, and
-                            ' the Catch at the report level drops the rest of that report.
+                            ' the Catch at the report level shows the error and drops the rest of
+                            ' that report.
                             Dim exD As New DateTime(Val(Mid(MasrafDetay.expenseDate, 1, 4)), Val(Mid(MasrafDetay.expenseDate, 5, 2)), Val(Mid(MasrafDetay.expenseDate, 7, 2)))
                             r.ExpenseDate = exD
                             Dim crD As New DateTime(Val(Mid(MasrafDetay.createDate, 1, 4)), Val(Mid(MasrafDetay.createDate, 5, 2)), Val(Mid(MasrafDetay.createDate, 7, 2)))
@@ -444,7 +446,10 @@ Partial Public Class FrmMain
                             _expenseTable.AdddtMasraflarRow(r)
                         Next
                     Catch ex As Exception
-
+                        LogDetay.Clear()
+                        LogDetay.AppendLine("Rapor:" + rapor.ToString())
+                        LogDetay.AppendLine(ex.Message)
+                        MiscHelpers.ShowMessage(LogDetay.ToString(), LOG_HATA)
                     End Try
 
 

@@ -57,6 +57,7 @@ Partial Public Class FrmMain
             request.AddJsonBody(lstTag)
 
             Dim response = Await client.ExecuteAsync(request)
+            client.Dispose()
 
             ' Only status 200 counts as success. Any other code shows the full reply and skips the
             ' reload.

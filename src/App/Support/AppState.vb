@@ -55,10 +55,13 @@ Module AppState
                                                                                                 cMessage.Clear()
                                                                                                 cMessage.AppendLine(EncodedStrings.ReadString(37028) & cError.ErrorContext.Error.Message)
                                                                                                 cMessage.AppendLine(EncodedStrings.ReadString(37041) & cError.ErrorContext.Path)
-                                                                                                cMessage.AppendLine(EncodedStrings.ReadString(37056) & cError.ErrorContext.Member.ToString)
+                                                                                                ' An error at the root has no member, so the name is empty there.
+                                                                                                Dim cMember As String = Convert.ToString(cError.ErrorContext.Member)
+                                                                                                cMessage.AppendLine(EncodedStrings.ReadString(37056) & cMember)
                                                                                                 ' Wraps every occurrence of the member name in the
                                                                                                 ' dumped object so the failing member stands out.
-                                                                                                cMessage.AppendLine(EncodedStrings.ReadString(37069) & JsonConvert.SerializeObject(cError.ErrorContext.OriginalObject, SerializerSettings).Replace(cError.ErrorContext.Member.ToString, EncodedStrings.ReadString(37082) & cError.ErrorContext.Member.ToString & EncodedStrings.ReadString(37153)))
+                                                                                                Dim cObject As String = JsonConvert.SerializeObject(cError.ErrorContext.OriginalObject, SerializerSettings)
+                                                                                                cMessage.AppendLine(EncodedStrings.ReadString(37069) & If(cMember = "", cObject, cObject.Replace(cMember, EncodedStrings.ReadString(37082) & cMember & EncodedStrings.ReadString(37153))))
                                                                                                 ShowMessage(cMessage.ToString, EncodedStrings.ReadString(2286))
                                                                                                 cError.ErrorContext.Handled = True
                                                                                             End Sub}

@@ -158,11 +158,13 @@ Module MiscHelpers
         End If
         Reader.Close()
         Dim Sizes As String() = cColumnSizes.Split(",")
-        ' Widths start at column 1; column 0 keeps its default width.
+        ' Widths start at column 1; column 0 keeps its default width. An empty entry leaves its
+        ' column's width as it is, and sizes beyond the last column are ignored.
         Dim columnno As Integer = 1
         If IsArray(Sizes) Then
             For Each str As String In Sizes
-                frmGenelGoster.DgvListe.Columns(columnno).Width = Val(str)
+                If columnno >= frmGenelGoster.DgvListe.Columns.Count Then Exit For
+                If str <> "" Then frmGenelGoster.DgvListe.Columns(columnno).Width = Val(str)
                 columnno = columnno + 1
             Next
         End If

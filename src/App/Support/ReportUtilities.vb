@@ -69,8 +69,11 @@ Module ReportUtilities
         ' The encoding is looked up by name. An unknown name throws before the file is created.
         ' Append is False, so a new file is always written from the start.
         writer = New StreamWriter(path, False, System.Text.Encoding.GetEncoding(EncodedStrings.ReadString(15399)))
-        writer.Write(content)
-        writer.Close()
+        Try
+            writer.Write(content)
+        Finally
+            writer.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -197,16 +200,15 @@ Module ReportUtilities
                         ' top of Discount. For Title 8, a taxable line has it taken back out. With
                         ' Discount 100 and Quantity 20, the result is 120 under Title 7, and 120
                         ' under Title 8 becomes 100. VB's / is floating division, so an integer
-                        ' Quantity is not truncated.
+                        ' Quantity is not truncated. The adjusted value is kept apart from the item,
+                        ' so exporting the same array again gives the same amounts.
+                        Dim discount As Double = headers(i).Items(j).Discount
                         If headers(i).Title = 7 And headers(i).Items(j).IsTaxable = False Then
-                            ' The adjusted value is written back into the item, so the caller's
-                            ' array keeps it after the export. Running the export again on the
-                            ' same array applies the factor again.
-                            headers(i).Items(j).Discount = headers(i).Items(j).Discount * (1 + headers(i).Items(j).Quantity / 100)
+                            discount = discount * (1 + headers(i).Items(j).Quantity / 100)
                         ElseIf headers(i).Title = 8 And headers(i).Items(j).IsTaxable Then
-                            headers(i).Items(j).Discount = headers(i).Items(j).Discount / (1 + headers(i).Items(j).Quantity / 100)
+                            discount = discount / (1 + headers(i).Items(j).Quantity / 100)
                         End If
-                        builder.AppendLine(EncodedStrings.ReadString(14321) + Str(headers(i).Items(j).Discount) + EncodedStrings.ReadString(14336))
+                        builder.AppendLine(EncodedStrings.ReadString(14321) + Str(discount) + EncodedStrings.ReadString(14336))
                         builder.AppendLine(EncodedStrings.ReadString(25406))
                         builder.AppendLine(EncodedStrings.ReadString(25463))
                         builder.AppendLine(EncodedStrings.ReadString(12688) + headers(i).Items(j).Currency + EncodedStrings.ReadString(12715))
@@ -232,7 +234,7 @@ Module ReportUtilities
                         End If
                         ' Tests Discount after the tax adjustment above, so an amount that only
                         ' becomes zero through it still triggers these lines.
-                        If headers(i).IsDraft = True And (headers(i).Items(j).Quantity = 0 Or headers(i).Items(j).Discount = 0) Then
+                        If headers(i).IsDraft = True And (headers(i).Items(j).Quantity = 0 Or discount = 0) Then
                             builder.AppendLine(EncodedStrings.ReadString(25218) + headers(i).Hash + EncodedStrings.ReadString(25251))
                             builder.AppendLine(EncodedStrings.ReadString(25286) + headers(i).Token + EncodedStrings.ReadString(25323))
                         End If
