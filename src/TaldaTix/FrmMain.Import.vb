@@ -64,7 +64,7 @@ Partial Public Class FrmMain
             Dim HataSay As Integer = 0
             Dim l As Integer = 0
 
-            Options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
+            Options.BaseUrl = New Uri(My.Settings.ServisAdresi)
             MyRequest = New RestRequest("Masraf/Liste", [Method].GET)
             MyRequest.Resource = "/kullanici/liste"
             MyRequest.Method = [Method].GET
@@ -153,7 +153,7 @@ Partial Public Class FrmMain
                 Dim minx As Integer
                 Dim maxx As Integer
                 If Me.TxtReportId.Text = "" Then
-                    Options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
+                    Options.BaseUrl = New Uri(My.Settings.ServisAdresi)
                     Dim x = "Masraf/Liste"
                     MyRequest = New RestRequest(x, [Method].GET)
                     ' The CURRENT_USER row reads the caller's own reports. Any other row uses
@@ -226,7 +226,7 @@ Partial Public Class FrmMain
 
                 ' One request is reused for all reports of this mapped row. Only Resource changes
                 ' inside the loop, so the headers are added once here.
-                Options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
+                Options.BaseUrl = New Uri(My.Settings.ServisAdresi)
                 MyRequest = New RestRequest("Masraf/Liste", [Method].GET)
                 MyRequest.Method = [Method].GET
 

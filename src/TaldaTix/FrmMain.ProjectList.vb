@@ -31,7 +31,7 @@ Namespace TaldaTix
             Try
                 Dim TagLst As New ExpenseModels.TagLst
 
-                options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
+                options.BaseUrl = New Uri(My.Settings.ServisAdresi)
                 request = New RestRequest("/Eb/AcikProjeler", Method.Get) With {.Method = Method.Get}
                 request.AddHeader("accept", "application/json")
                 request.AddHeader("ApiKey", sExp)

@@ -48,7 +48,7 @@ Partial Public Class FrmMain
             Dim client = New RestClient(options)
             Dim request = New RestRequest("/tags", Method.Get)
 
-            options.BaseUrl = New Uri(SettingsHelper.Settings.ServisAdresi)
+            options.BaseUrl = New Uri(My.Settings.ServisAdresi)
             request = New RestRequest("/tags") With {
                 .Method = Method.Post
             }

@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 
-Namespace App.Support
+Namespace My.Resources
 
     '''<summary>
     '''  A strongly-typed resource class, for looking up localized strings, etc.
@@ -10,7 +10,7 @@ Namespace App.Support
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
      Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
-    Friend Module ResourceStrings
+    Friend Module Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
@@ -23,7 +23,7 @@ Namespace App.Support
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    resourceMan = New Global.System.Resources.ResourceManager("TaldaTix.Resources", GetType(ResourceStrings).Assembly)
+                    resourceMan = New Global.System.Resources.ResourceManager("TaldaTix.Resources", GetType(Resources).Assembly)
                 End If
                 Return resourceMan
             End Get
