@@ -88,8 +88,8 @@ Public Class FrmGiris
 
                     Try
                         AppState.QueryBuilder.Clear()
-                        Dim SQLST As Text.StringBuilder = AppState.QueryBuilder.AppendLine("USE " & InvoiceExporter.Settings.databasePart)
-                        Dim SQLST2 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("Go")
+                        AppState.QueryBuilder.AppendLine("USE " & InvoiceExporter.Settings.databasePart)
+                        AppState.QueryBuilder.AppendLine("Go")
 
                         AppState.Reader = MiscHelpers.ExecuteReader(AppState.QueryBuilder)
                         AppState.Reader.Close()
@@ -112,7 +112,7 @@ Public Class FrmGiris
 
     Private Sub LlbSQLBilgileri_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LlbSQLBilgileri.LinkClicked
         Dim fSQL As New FrmSQLinfo()
-        Dim DR As DialogResult = fSQL.ShowDialog(Me)
+        fSQL.ShowDialog(Me)
     End Sub
 
     ''' <summary>
@@ -206,7 +206,6 @@ Public Class FrmGiris
             BtEvet.Enabled = False
 
             Dim info As New ProcessStartInfo()
-            Dim proc As New Process()
             info.UseShellExecute = True
             info.FileName = LlbLOyol.Text
             info.WindowStyle = ProcessWindowStyle.Normal
@@ -332,48 +331,48 @@ Public Class FrmGiris
                 ' The first batch creates the ixderel schema when it is missing. CREATE SCHEMA
                 ' must be the only statement in its batch, so it runs through EXEC. The SELECTs
                 ' only return diagnostic rows.
-                Dim SQLST As Text.StringBuilder = AppState.QueryBuilder.Clear()
+                AppState.QueryBuilder.Clear()
                 AppState.QueryBuilder.AppendLine("IF (EXISTS(SELECT * FROM INFORMATION_SCHEMA.SCHEMATA WHERE SCHEMA_NAME = 'ixderel'))")
-                Dim SQLST1 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("BEGIN")
+                AppState.QueryBuilder.AppendLine("BEGIN")
                 AppState.QueryBuilder.AppendLine("    SELECT * FROM INFORMATION_SCHEMA.SCHEMATA")
-                Dim SQLST2 As Text.StringBuilder = AppState.QueryBuilder.AppendLine(" ")
-                Dim SQLST3 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("           WHERE SCHEMA_NAME = 'ixderel'")
-                Dim SQLST4 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    SELECT SP.name,SP.principal_id FROM sys.schemas SP")
-                Dim SQLST5 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("   ")
+                AppState.QueryBuilder.AppendLine(" ")
+                AppState.QueryBuilder.AppendLine("           WHERE SCHEMA_NAME = 'ixderel'")
+                AppState.QueryBuilder.AppendLine("    SELECT SP.name,SP.principal_id FROM sys.schemas SP")
+                AppState.QueryBuilder.AppendLine("   ")
                 AppState.QueryBuilder.AppendLine("           WHERE SP.name = 'ixderel'")
-                Dim SQLST6 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    ")
-                Dim SQLST7 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    SELECT DP.[name],DP.type,DP.type_desc,DP.create_date,DP.modify_date,DP.default_schema_name FROM sys.database_principals DP JOIN sys.schemas SP ON SP.principal_id=DP.principal_id WHERE SP.name = 'ixderel'")
-                Dim SQLST8 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("      ")
-                Dim SQLST9 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("END")
-                Dim SQLSta As Text.StringBuilder = AppState.QueryBuilder.AppendLine("")
-                AppState.QueryBuilder.AppendLine("IF (NOT EXISTS(SELECT * FROM INFORMATION_SCHEMA.SCHEMATA WHERE SCHEMA_NAME = 'ixderel'))")
-                Dim SQLSta1 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("BEGIN")
-                Dim SQLSta2 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("  DECLARE @S VARCHAR(700)")
-                Dim SQLSta3 As Text.StringBuilder = AppState.QueryBuilder.AppendLine(" ")
-                Dim SQLSta4 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("  SELECT @S='CREATE SCHEMA [ixderel] AUTHORIZATION [dbo]'")
-                AppState.QueryBuilder.AppendLine("  EXEC (@S)")
-                Dim SQLSta5 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("   ")
-                Dim SQLSta6 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    SELECT * FROM INFORMATION_SCHEMA.SCHEMATA WHERE SCHEMA_NAME = 'ixderel'")
-                Dim SQLSta7 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    ")
-                Dim SQLSta8 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    SELECT DP.[name],DP.type,DP.type_desc,DP.create_date,DP.modify_date,DP.default_schema_name FROM sys.database_principals DP JOIN sys.schemas SP ON SP.principal_id=DP.principal_id WHERE SP.name = 'ixderel'")
-                Dim SQLSta9 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("      ")
-                Dim SQLStb As Text.StringBuilder = AppState.QueryBuilder.AppendLine("END")
-                AppState.QueryBuilder.AppendLine("")
-                Dim SQLStb1 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("IF (EXISTS(SELECT * FROM sys.schemas WHERE name = 'dbo'))")
-                Dim SQLStb2 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("BEGIN")
-                Dim SQLStb3 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("    SELECT name,principal_id FROM sys.schemas WHERE name in ('dbo','ixderel')")
+                AppState.QueryBuilder.AppendLine("    ")
+                AppState.QueryBuilder.AppendLine("    SELECT DP.[name],DP.type,DP.type_desc,DP.create_date,DP.modify_date,DP.default_schema_name FROM sys.database_principals DP JOIN sys.schemas SP ON SP.principal_id=DP.principal_id WHERE SP.name = 'ixderel'")
+                AppState.QueryBuilder.AppendLine("      ")
                 AppState.QueryBuilder.AppendLine("END")
-                Dim SQLStb4 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("")
+                AppState.QueryBuilder.AppendLine("")
+                AppState.QueryBuilder.AppendLine("IF (NOT EXISTS(SELECT * FROM INFORMATION_SCHEMA.SCHEMATA WHERE SCHEMA_NAME = 'ixderel'))")
+                AppState.QueryBuilder.AppendLine("BEGIN")
+                AppState.QueryBuilder.AppendLine("  DECLARE @S VARCHAR(700)")
+                AppState.QueryBuilder.AppendLine(" ")
+                AppState.QueryBuilder.AppendLine("  SELECT @S='CREATE SCHEMA [ixderel] AUTHORIZATION [dbo]'")
+                AppState.QueryBuilder.AppendLine("  EXEC (@S)")
+                AppState.QueryBuilder.AppendLine("   ")
+                AppState.QueryBuilder.AppendLine("    SELECT * FROM INFORMATION_SCHEMA.SCHEMATA WHERE SCHEMA_NAME = 'ixderel'")
+                AppState.QueryBuilder.AppendLine("    ")
+                AppState.QueryBuilder.AppendLine("    SELECT DP.[name],DP.type,DP.type_desc,DP.create_date,DP.modify_date,DP.default_schema_name FROM sys.database_principals DP JOIN sys.schemas SP ON SP.principal_id=DP.principal_id WHERE SP.name = 'ixderel'")
+                AppState.QueryBuilder.AppendLine("      ")
+                AppState.QueryBuilder.AppendLine("END")
+                AppState.QueryBuilder.AppendLine("")
+                AppState.QueryBuilder.AppendLine("IF (EXISTS(SELECT * FROM sys.schemas WHERE name = 'dbo'))")
+                AppState.QueryBuilder.AppendLine("BEGIN")
+                AppState.QueryBuilder.AppendLine("    SELECT name,principal_id FROM sys.schemas WHERE name in ('dbo','ixderel')")
+                AppState.QueryBuilder.AppendLine("END")
+                AppState.QueryBuilder.AppendLine("")
                 AppState.QueryBuilder.AppendLine("")
                 AppState.QueryBuilder.AppendLine("IF (EXISTS(SELECT * FROM sys.database_principals WHERE name = 'dbo'))")
-                Dim SQLStb5 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("BEGIN")
+                AppState.QueryBuilder.AppendLine("BEGIN")
                 AppState.QueryBuilder.AppendLine("    SELECT [name],type_desc,default_schema_name FROM sys.database_principals WHERE name = 'dbo'")
-                Dim SQLStb6 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("END")
-                Dim SQLStb7 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("")
+                AppState.QueryBuilder.AppendLine("END")
+                AppState.QueryBuilder.AppendLine("")
 
                 Call MiscHelpers.ExecuteCommand(AppState.QueryBuilder)
 
-                Dim SQLStc As Text.StringBuilder = AppState.QueryBuilder.Clear()
+                AppState.QueryBuilder.Clear()
                 ' The name reaches SQL as a parameter, and QUOTENAME makes it a bracketed
                 ' identifier. For example, ab]c becomes [ab]]c], so the name cannot end the GRANT
                 ' text early.
@@ -381,23 +380,23 @@ Public Class FrmGiris
                 AppState.Command.Parameters("@UserName").Value = AppState.LastQuery
 
                 AppState.QueryBuilder.AppendLine("")
-                Dim SQLStc1 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("-- Başarıyla --")
+                AppState.QueryBuilder.AppendLine("-- Başarıyla --")
                 ' Grants read access on ixderel and EXECUTE to the user, and makes ixderel the
                 ' user's default schema. This needs a matching database user and rights to grant.
-                Dim SQLStc2 As Text.StringBuilder = AppState.QueryBuilder.AppendLine("IF @UserName IS NOT NULL BEGIN DECLARE @G NVARCHAR(700) SET @G = 'GRANT SELECT ON SCHEMA::[ixderel] TO ' + QUOTENAME(@UserName) + '; GRANT EXECUTE TO ' + QUOTENAME(@UserName) + '; ALTER USER ' + QUOTENAME(@UserName) + ' WITH DEFAULT_SCHEMA=[ixderel]' EXEC (@G) END")
+                AppState.QueryBuilder.AppendLine("IF @UserName IS NOT NULL BEGIN DECLARE @G NVARCHAR(700) SET @G = 'GRANT SELECT ON SCHEMA::[ixderel] TO ' + QUOTENAME(@UserName) + '; GRANT EXECUTE TO ' + QUOTENAME(@UserName) + '; ALTER USER ' + QUOTENAME(@UserName) + ' WITH DEFAULT_SCHEMA=[ixderel]' EXEC (@G) END")
 
                 Call MiscHelpers.ExecuteCommand(AppState.QueryBuilder)
 
             Catch ex As Exception
                 MiscHelpers.ResetCursor()
-                Dim SQLStd As Text.StringBuilder = StrK.Clear()
-                Dim SQLStd1 As Text.StringBuilder = StrK.AppendLine(ex.Message)
+                StrK.Clear()
+                StrK.AppendLine(ex.Message)
                 If Not IsNothing(ex.InnerException) Then
                     StrK.AppendLine(ex.InnerException.ToString)
                 End If
                 Dim st As New StackTrace(ex, True)
-                Dim SQLStd2 As Text.StringBuilder = StrK.AppendLine("Line Read :  " & st.GetFrame(0).GetFileLineNumber().ToString)
-                Dim SQLStd3 As Text.StringBuilder = StrK.AppendLine(ex.StackTrace)
+                StrK.AppendLine("Line Read :  " & st.GetFrame(0).GetFileLineNumber().ToString)
+                StrK.AppendLine(ex.StackTrace)
                 MiscHelpers.ShowMessage(StrK.ToString, lnsTitBslk)
                 Exit Sub
             End Try
@@ -411,9 +410,9 @@ Public Class FrmGiris
         Catch ex As Exception
             MiscHelpers.ResetCursor()
             StrK.Clear()
-            StrK = StrK.AppendLine(ex.Message)
+            StrK.AppendLine(ex.Message)
             If Not IsNothing(ex.InnerException) Then
-                StrK = StrK.AppendLine(ex.InnerException.ToString)
+                StrK.AppendLine(ex.InnerException.ToString)
 
                 If ex.InnerException.ToString.Contains(MutbkLogRegUnityMgr) Then
                     gbLogin.Visible = False

@@ -136,7 +136,7 @@ Partial Public Class FrmMain
         Dim Bekle As New FrmMasrafVeri
         Bekle.TxtVeriDetay.Text = _expenseGridView.GetRowCellValue(_expenseGridView.FocusedRowHandle, "VERI").ToString
         Bekle.TxtVeriDetay.Select(0, 0)
-        Dim Sonuc As DialogResult = Bekle.ShowDialog(Me)
+        Bekle.ShowDialog(Me)
         ' ShowDialog does not dispose the form when it closes, so it is disposed here.
         Bekle.Dispose()
     End Sub

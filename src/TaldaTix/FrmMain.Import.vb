@@ -59,8 +59,7 @@ Partial Public Class FrmMain
             Me.txtGelenVeri.Invoke(Sub()
                                        Me.txtGelenVeri.Text = ""
                                    End Sub)
-            Dim cc As Integer = 0
-            cc = DgvEsleme.Rows.Count - 1
+            Dim cc As Integer = DgvEsleme.Rows.Count - 1
             Dim HataSay As Integer = 0
             Dim l As Integer = 0
 
@@ -154,8 +153,7 @@ Partial Public Class FrmMain
                 Dim maxx As Integer
                 If Me.TxtReportId.Text = "" Then
                     Options.BaseUrl = New Uri(My.Settings.ServisAdresi)
-                    Dim x = "Masraf/Liste"
-                    MyRequest = New RestRequest(x, [Method].GET)
+                    MyRequest = New RestRequest("Masraf/Liste", [Method].GET)
                     ' The CURRENT_USER row reads the caller's own reports. Any other row uses
                     ' mapping cell 0 as the path.
                     If DgvEsleme.Rows(i).Cells(0).Value.ToString = CURRENT_USER Then
@@ -285,7 +283,6 @@ Partial Public Class FrmMain
 
 
                         For j As Integer = 0 To MMasraflar.expenseList.Count - 1
-                            MasrafDetay = New ExpenseModels.MsDetay
                             MasrafDetay = MMasraflar.expenseList(j)
                             Dim subComId = MMasraflar.expenseList(j).subcompanyId
 
@@ -329,11 +326,8 @@ Partial Public Class FrmMain
                             ' value gives 0 from Val. The DateTime constructor then throws, and
                             ' the Catch at the report level shows the error and drops the rest of
                             ' that report.
-                            Dim exD As New DateTime(Val(Mid(MasrafDetay.expenseDate, 1, 4)), Val(Mid(MasrafDetay.expenseDate, 5, 2)), Val(Mid(MasrafDetay.expenseDate, 7, 2)))
-                            r.ExpenseDate = exD
-                            Dim crD As New DateTime(Val(Mid(MasrafDetay.createDate, 1, 4)), Val(Mid(MasrafDetay.createDate, 5, 2)), Val(Mid(MasrafDetay.createDate, 7, 2)))
-
-                            r.CreateDate = crD
+                            r.ExpenseDate = New DateTime(Val(Mid(MasrafDetay.expenseDate, 1, 4)), Val(Mid(MasrafDetay.expenseDate, 5, 2)), Val(Mid(MasrafDetay.expenseDate, 7, 2)))
+                            r.CreateDate = New DateTime(Val(Mid(MasrafDetay.createDate, 1, 4)), Val(Mid(MasrafDetay.createDate, 5, 2)), Val(Mid(MasrafDetay.createDate, 7, 2)))
 
                             r.Amount = MasrafDetay.amount
 
@@ -471,7 +465,7 @@ Partial Public Class FrmMain
             For Each row As ExpenseDataSet.dtMasraflarRow In _expenseTable
                 ' A row counts as already present when both its firm number and its expense id
                 ' match an existing LOGICALREF row.
-                If CType(LFT.Select("LFrmNr='" + Val(row.LFrmNr).ToString() + "' AND Id='" + row.Id.ToString() + "'"), ExpenseDataSet.dtLFtListeRow()).Count > 0 Then
+                If LFT.Select("LFrmNr='" + Val(row.LFrmNr).ToString() + "' AND Id='" + row.Id.ToString() + "'").Count > 0 Then
                     Me.DdgvTmp.Invoke(Sub()
                                           row.Durum = "Db'ye Yazılamadı.)(LFT)"
                                       End Sub)

@@ -43,8 +43,7 @@ Partial Public Class FrmMain
 
         Try
             MiscHelpers.ShowWaitCursor(Nothing)
-            Dim ap As System.Data.SqlClient.SqlParameter
-            ap = AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), Data.SqlDbType.VarChar)
+            AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), Data.SqlDbType.VarChar)
             AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.LastQuery
             AppState.QueryBuilder.Clear()
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(2289))
@@ -104,8 +103,7 @@ Partial Public Class FrmMain
             AppState.Reader.Close()
             AppState.QueryBuilder.Clear()
 
-            Dim ap2 As System.Data.SqlClient.SqlParameter
-            ap2 = AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), Data.SqlDbType.VarChar)
+            AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), Data.SqlDbType.VarChar)
             AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.LastQuery
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(2289))
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(5633))
@@ -114,29 +112,29 @@ Partial Public Class FrmMain
             Talep = False : Iade = False : Ofis = False : Proje = False
             If AppState.Reader.HasRows Then
                 While AppState.Reader.Read
-                    Dim varss3 = DgvMLEsleme.Rows.Add(AppState.Reader.Item(0), AppState.Reader.Item(1))
+                    DgvMLEsleme.Rows.Add(AppState.Reader.Item(0), AppState.Reader.Item(1))
                     If AppState.Reader.Item(0).ToString = EncodedStrings.ReadString(5748) Then Talep = True
                     If AppState.Reader.Item(0).ToString = EncodedStrings.ReadString(5777) Then Iade = True
                     If AppState.Reader.Item(0).ToString = EncodedStrings.ReadString(5798) Then Ofis = True
                     If AppState.Reader.Item(0).ToString = EncodedStrings.ReadString(5829) Then Proje = True
                 End While
             Else
-                Dim varss1 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5844), "")
-                Dim varss2 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5871), "")
-                Dim varss4 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5894), "")
-                Dim varss3 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5748), "")
-                Dim varss5 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5777), "")
-                Dim varss6 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5798), "")
-                Dim varss7 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5829), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5844), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5871), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5894), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5748), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5777), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5798), "")
+                DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5829), "")
                 Talep = True : Iade = True : Ofis = True : Proje = True
             End If
 
             ' Adds any of the four required keys the stored table lacked, so each always has a row
             ' to edit.
-            If Not Talep Then Dim varss3 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5748), "")
-            If Not Iade Then Dim varss5 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5777), "")
-            If Not Ofis Then Dim varss6 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5798), "")
-            If Not Proje Then Dim varss7 = DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5829), "")
+            If Not Talep Then DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5748), "")
+            If Not Iade Then DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5777), "")
+            If Not Ofis Then DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5798), "")
+            If Not Proje Then DgvMLEsleme.Rows.Add(EncodedStrings.ReadString(5829), "")
 
             AppState.Reader.Close()
             ' Closing reads this thread. If loading fails before this point, it is still Nothing,

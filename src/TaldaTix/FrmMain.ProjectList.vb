@@ -13,7 +13,7 @@ Namespace TaldaTix
             MiscHelpers.ShowWaitCursor(Nothing)
             BtPrjListele.Invoke(New CompletionHandler(AddressOf PrepareProjectListButton))
             ProjectGrid.Invoke(New CompletionHandler(AddressOf FitProjectGridColumns))
-            Dim x = ProjectGrid.Invoke(New CompletionHandler(AddressOf PrepareProjectGrid))
+            ProjectGrid.Invoke(New CompletionHandler(AddressOf PrepareProjectGrid))
             Dim sExp As String = ""
             ' The key is read on the UI thread before it is sent as the ApiKey header.
             txtApiKey.Invoke(New CompletionHandler(Sub()
@@ -23,13 +23,13 @@ Namespace TaldaTix
             Dim r As RestResponse
             Dim options = New RestClientOptions With {.UserAgent = "ExpenseSync"}
             Dim client = New RestClient(options)
-            Dim request = New RestRequest("/Eb/AcikProjeler", Method.Get)
+            Dim request As RestRequest
             Dim sData As New StringBuilder("")
             ProjectGrid.Invoke(New CompletionHandler(AddressOf ClearProjectGrid))
 
 
             Try
-                Dim TagLst As New ExpenseModels.TagLst
+                Dim TagLst As ExpenseModels.TagLst
 
                 options.BaseUrl = New Uri(My.Settings.ServisAdresi)
                 request = New RestRequest("/Eb/AcikProjeler", Method.Get) With {.Method = Method.Get}

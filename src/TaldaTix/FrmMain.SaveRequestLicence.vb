@@ -37,9 +37,9 @@ Partial Public Class FrmMain
             ' The same three parameters serve every statement in this method. Only their values
             ' and CommandText change between executions.
             AppState.Command.Connection = AppState.Connection
-            Dim pKApiKey As SqlClient.SqlParameter = AppState.Command.Parameters.Add(EncodedStrings.ReadString(8391), SqlDbType.VarChar)
-            Dim pKApiTmp As SqlClient.SqlParameter = AppState.Command.Parameters.Add(EncodedStrings.ReadString(8398), SqlDbType.VarChar)
-            Dim pLsncdServer As SqlClient.SqlParameter = AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), SqlDbType.VarChar)
+            AppState.Command.Parameters.Add(EncodedStrings.ReadString(8391), SqlDbType.VarChar)
+            AppState.Command.Parameters.Add(EncodedStrings.ReadString(8398), SqlDbType.VarChar)
+            AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), SqlDbType.VarChar)
 
             AppState.Command.Parameters(EncodedStrings.ReadString(8391)).Value = EncodedStrings.ReadString(5594)
             AppState.Command.Parameters(EncodedStrings.ReadString(8398)).Value = txtApiKey.Text
@@ -52,7 +52,7 @@ Partial Public Class FrmMain
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8597))
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8628))
             AppState.Command.CommandText = AppState.QueryBuilder.ToString
-            Dim a As Integer = AppState.Command.ExecuteNonQuery
+            AppState.Command.ExecuteNonQuery()
 
             Dim sTumu As String = ""
 
@@ -117,7 +117,7 @@ Partial Public Class FrmMain
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8597))
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8628))
             AppState.Command.CommandText = AppState.QueryBuilder.ToString
-            Dim a2 As Integer = AppState.Command.ExecuteNonQuery
+            AppState.Command.ExecuteNonQuery()
 
             sTumu = ""
 
@@ -153,7 +153,7 @@ Partial Public Class FrmMain
                 AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8597))
                 AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8628))
                 AppState.Command.CommandText = AppState.QueryBuilder.ToString
-                Dim aInt As Integer = AppState.Command.ExecuteNonQuery
+                AppState.Command.ExecuteNonQuery()
 
             Next
 
@@ -224,7 +224,7 @@ Partial Public Class FrmMain
 
             ' Invoke blocks until the UI thread has run the lambda, so sXAuthrztn is filled before
             ' the header is added.
-            Dim eTmp As Object = txtApiKey.Invoke(New CompletionHandler(Sub() sXAuthrztn = txtApiKey.Text))
+            txtApiKey.Invoke(New CompletionHandler(Sub() sXAuthrztn = txtApiKey.Text))
             Dim sRestURL As String = EncodedStrings.ReadString(8969) + LnkIn
 
             Dim CookieJar As New CookieContainer
@@ -329,9 +329,9 @@ Partial Public Class FrmMain
     Private Sub UpdateProgressLabel(ByVal sDesc As String)
 
         Me.Invoke(New CompletionHandler(AddressOf ShowBusyLabel))
-        Dim eTmp As Object = lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelText))
+        lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelText))
         lbPBYaz.Invoke(New CompletionHandler(Sub() lbPBYaz.Text = sDesc))
-        Dim eTmp2 As Object = lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelState))
+        lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelState))
 
 
     End Sub
@@ -342,7 +342,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub CheckLicense(ByVal sender As Object, ByVal e As EventArgs) Handles BtOku.Click
 
-        Dim eTmp As Object = BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = False))
+        BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = False))
 
         Try
             Dim wsLS As New wsLisans.LisansKontrolClient
@@ -358,7 +358,7 @@ Partial Public Class FrmMain
 
                 wsLS.Close()
 
-                Dim eTmp2 As Object = BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = True))
+                BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = True))
 
 
                 Return
@@ -370,7 +370,7 @@ Partial Public Class FrmMain
         Catch ex As Exception
             MiscHelpers.ShowMessage(ex.Message, EncodedStrings.ReadString(2286))
 
-            Dim eTmp2 As Object = BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = True))
+            BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = True))
 
 
             Return

@@ -26,9 +26,8 @@ Partial Public Class FrmMain
 
         Try
             Dim lstTag As New List(Of ExpenseModels.Tag)
-            ' Only the ticked rows are sent. The cast relies on the table being the typed dtPrjLst
-            ' table.
-            Dim dr1 As ExpenseDataSet.dtPrjLstRow() = DirectCast(_projectListTable.Select("SEC=True"), ExpenseDataSet.dtPrjLstRow())
+            ' Only the ticked rows are sent.
+            Dim dr1 As ExpenseDataSet.dtPrjLstRow() = _projectListTable.Select("SEC=True")
             ' With no ticked rows, the service is never called.
             If dr1.Count = 0 Then
                 MiscHelpers.ResetCursor()
@@ -46,7 +45,7 @@ Partial Public Class FrmMain
 
             Dim options = New RestClientOptions With {.UserAgent = "randomUserAgent"}
             Dim client = New RestClient(options)
-            Dim request = New RestRequest("/tags", Method.Get)
+            Dim request As RestRequest
 
             options.BaseUrl = New Uri(My.Settings.ServisAdresi)
             request = New RestRequest("/tags") With {

@@ -349,7 +349,7 @@ Module InvoiceExporter
                 End If
                 ' Account codes are filled in on the fully built header and lines, so this call
                 ' has to come after every line has been appended and before Post.
-                Dim kdv As Boolean = d.FillAccCodes()
+                d.FillAccCodes()
 
                 ' A failed post is reported to the user and the loop moves on to the next header.
                 ' Nothing is thrown, and headers that were already posted stay posted.

@@ -11,9 +11,9 @@ Module MiscHelpers
     Public Sub ShowMessage(ByVal cMesaj As String, ByVal cTip As String)
         Select Case cTip
             Case EncodedStrings.ReadString(2286)
-                Dim dr As MsgBoxResult = MsgBox(cMesaj, MsgBoxStyle.Critical, EncodedStrings.ReadString(29225))
+                MsgBox(cMesaj, MsgBoxStyle.Critical, EncodedStrings.ReadString(29225))
             Case EncodedStrings.ReadString(2620)
-                Dim dr As MsgBoxResult = MsgBox(cMesaj, MsgBoxStyle.Information, EncodedStrings.ReadString(29234))
+                MsgBox(cMesaj, MsgBoxStyle.Information, EncodedStrings.ReadString(29234))
         End Select
     End Sub
 
@@ -58,10 +58,7 @@ Module MiscHelpers
     Public Function ExecuteReader(ByVal cQuery As StringBuilder) As SqlDataReader
         Try
             If IsConnectionOpen = False Then
-                Select Case ExportFolder
-                    Case Else
-                        ConnectionString = EncodedStrings.ReadString(8291) & InvoiceExporter.Settings.serverPart & EncodedStrings.ReadString(8316) & InvoiceExporter.Settings.databasePart & EncodedStrings.ReadString(8351) & InvoiceExporter.Settings.userPart & EncodedStrings.ReadString(8370) & InvoiceExporter.Settings.passwordPart & EncodedStrings.ReadString(29245) & AppConnectionTag & EncodedStrings.ReadString(5916)
-                End Select
+                ConnectionString = EncodedStrings.ReadString(8291) & InvoiceExporter.Settings.serverPart & EncodedStrings.ReadString(8316) & InvoiceExporter.Settings.databasePart & EncodedStrings.ReadString(8351) & InvoiceExporter.Settings.userPart & EncodedStrings.ReadString(8370) & InvoiceExporter.Settings.passwordPart & EncodedStrings.ReadString(29245) & AppConnectionTag & EncodedStrings.ReadString(5916)
                 Connection.ConnectionString = ConnectionString
                 Connection.Open()
                 IsConnectionOpen = True
@@ -102,10 +99,7 @@ Module MiscHelpers
     Public Sub ExecuteCommand(ByVal cQuery As StringBuilder)
         Try
             If IsConnectionOpen = False Then
-                Select Case ExportFolder
-                    Case Else
-                        ConnectionString = EncodedStrings.ReadString(8291) & InvoiceExporter.Settings.serverPart & EncodedStrings.ReadString(8316) & InvoiceExporter.Settings.databasePart & EncodedStrings.ReadString(8351) & InvoiceExporter.Settings.userPart & EncodedStrings.ReadString(8370) & InvoiceExporter.Settings.passwordPart & EncodedStrings.ReadString(29245) & AppConnectionTag & EncodedStrings.ReadString(5916)
-                End Select
+                ConnectionString = EncodedStrings.ReadString(8291) & InvoiceExporter.Settings.serverPart & EncodedStrings.ReadString(8316) & InvoiceExporter.Settings.databasePart & EncodedStrings.ReadString(8351) & InvoiceExporter.Settings.userPart & EncodedStrings.ReadString(8370) & InvoiceExporter.Settings.passwordPart & EncodedStrings.ReadString(29245) & AppConnectionTag & EncodedStrings.ReadString(5916)
                 Connection.ConnectionString = ConnectionString
                 Connection.Open()
                 IsConnectionOpen = True
@@ -126,7 +120,7 @@ Module MiscHelpers
 
     Public Sub ShowListDialog(cBaslik As String, cQuery As StringBuilder, cTamEkran As Boolean, cIliskilendirmeForm As System.Windows.Forms.Form,
                               Optional cColumnSizes As String = "", Optional cGridColSText As String = "")
-        Dim bs As New BindingSource(), dt As New DataTable()
+        Dim dt As New DataTable()
         If cTamEkran = True Then
             frmGenelGoster.ControlBox = True
         Else
@@ -170,11 +164,10 @@ Module MiscHelpers
         End If
         frmGenelGoster.TxtAra.Text = ""
         frmGenelGoster.Text = cBaslik
-        Dim dr As DialogResult = frmGenelGoster.ShowDialog(cIliskilendirmeForm)
+        frmGenelGoster.ShowDialog(cIliskilendirmeForm)
     End Sub
 
     Public Sub ShowDataTableDialog(cBaslik As String, dt As DataTable, cTamEkran As Boolean, cIliskilendirmeForm As System.Windows.Forms.Form, Optional cGridColSText As String = "", Optional IntimeUpdate As Boolean = False)
-        Dim bs As New BindingSource()
         If cTamEkran = True Then
             frmGenelGoster.ControlBox = True
         Else
@@ -191,7 +184,7 @@ Module MiscHelpers
         End If
         frmGenelGoster.TxtAra.Text = ""
         frmGenelGoster.Text = cBaslik
-        Dim dr As DialogResult = frmGenelGoster.ShowDialog(cIliskilendirmeForm)
+        frmGenelGoster.ShowDialog(cIliskilendirmeForm)
     End Sub
 
     ''' <summary>
@@ -216,8 +209,7 @@ Module MiscHelpers
     Public Function DateToInt(TimeNow As DateTime) As Int32
         Dim RV As Int32 = 1
         Try
-            Dim xTime As DateTime = TimeNow
-            RV = xTime.Millisecond + xTime.Second * 256 + xTime.Minute * 65536 + xTime.Hour * 16777216
+            RV = TimeNow.Millisecond + TimeNow.Second * 256 + TimeNow.Minute * 65536 + TimeNow.Hour * 16777216
         Catch ex As Exception
         End Try
         Return RV
@@ -227,8 +219,7 @@ Module MiscHelpers
     ''' Clipboard.SetText throws on null or empty text and needs an STA thread.
     ''' </summary>
     Public Sub CopyToClipboard([cStr] As String)
-        Dim txt As String = [cStr]
-        Clipboard.SetText(txt)
+        Clipboard.SetText([cStr])
     End Sub
 
 
