@@ -43,7 +43,7 @@ Public Class LoginTests
         _login.BtGiris.PerformClick()
         Assert.True(WaitFor(Function() MainWindow() IsNot Nothing AndAlso _login.IsDisposed))
         Assert.Equal("dbhost", InvoiceExporter.Settings.serverPart)
-        Assert.Equal("S-1", InvoiceExporter.Settings.versionPart)
+        Assert.Equal("S-1", InvoiceExporter.Settings.serialPart)
         Assert.Contains(Messages, Function(m) m.Contains("initialization string"))
     End Sub
 

@@ -50,7 +50,7 @@ Public Class MainWindowTests
                                        f.Close()
                                    End Sub)
         Main._expenseGridView.FocusedRowHandle = 1
-        Invoke(Main, "EditDetail", Main.BtDetayGoster, Nothing)
+        Invoke(Main, "ShowDetail", Main.BtDetayGoster, Nothing)
         Assert.Equal("{ ""id"": 2 }", shown)
     End Sub
 
@@ -92,7 +92,7 @@ Public Class MainWindowTests
         AddExpense(9).SEC = True
         Dim before = MessageCount()
         Answer = DialogResult.Yes
-        Invoke(Main, "ExportLinkClicked", Main.llbAktarimBildir, Nothing)
+        Invoke(Main, "ReportTransferLinkClicked", Main.llbAktarimBildir, Nothing)
         Assert.True(WaitFor(Function() Main.llbAktarimBildir.Enabled AndAlso MessageCount() = before + 3))
         Assert.Equal(2, Messages.Skip(before + 1).Count(Function(m) m.Contains("URI")))
     End Sub

@@ -63,7 +63,7 @@ Public Class ServiceTests
                                   rows = f.DgvListe.RowCount
                                   f.Close()
                               End Sub)
-        Invoke(Main, "LoadApiKey", Main.BtMTLLst, EventArgs.Empty)
+        Invoke(Main, "ListApiKeys", Main.BtMTLLst, EventArgs.Empty)
         Assert.Equal(0, rows)
         Assert.Equal("KEY-1", Main.txtApiKey.Text)
     End Sub
@@ -102,7 +102,7 @@ Public Class ServiceTests
         StartExpenses()
         Main.txtApiKey.Text = "KEY-1"
         Dim before = MessageCount()
-        Invoke(Main, "StartTagThread", Main.BtPrjListele, EventArgs.Empty)
+        Invoke(Main, "StartTagReadThread", Main.BtPrjListele, EventArgs.Empty)
         Assert.True(WaitForMessage("initialization string", before))
         Assert.True(WaitFor(Function() Main.BtPrjListele.Enabled))
     End Sub
@@ -114,7 +114,7 @@ Public Class ServiceTests
         Dim projects = CType(GetType(FrmMain).GetField("_projectListTable", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main), ExpenseDataSet.dtPrjLstDataTable)
         projects.AdddtPrjLstRow(True, "P-100", "Yeni proje")
         projects.AdddtPrjLstRow(False, "P-200", "Seçilmedi")
-        Invoke(Main, "StartRefreshThread", Main.BtPrjToTag, EventArgs.Empty)
+        Invoke(Main, "StartTagPostThread", Main.BtPrjToTag, EventArgs.Empty)
         Dim before = MessageCount()
         Assert.True(WaitForMessage("success", before))
         Assert.True(WaitForMessage("initialization string", before))
@@ -126,7 +126,7 @@ Public Class ServiceTests
     Public Sub TagPushWithNothingTickedPostsNothing()
         StartExpenses()
         Main.txtApiKey.Text = "KEY-1"
-        Invoke(Main, "StartRefreshThread", Main.BtPrjToTag, EventArgs.Empty)
+        Invoke(Main, "StartTagPostThread", Main.BtPrjToTag, EventArgs.Empty)
         Assert.True(WaitFor(Function() Main.lbPBYaz.Text = "Taglen."))
         Assert.Single(_expenses.Tags)
     End Sub

@@ -57,7 +57,7 @@ Public Class TransferTests
 
     <Fact>
     Public Sub InSqlModeTheFileWriteEndsAtItsHiddenEncoding()
-        AppState.IsInitialized = True
+        AppState.IsSqlMode = True
         AddExpense(7).SEC = True
         Dim before = MessageCount()
         ClickAktar()

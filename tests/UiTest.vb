@@ -21,7 +21,7 @@ Public MustInherit Class UiTest
     Protected Sub New()
         IO.File.WriteAllText(AppState.Settings.GetConfigFileLocation(), "<veriler></veriler>")
         InvoiceExporter.Settings = New InvoiceExporter.ConnectionSettings
-        AppState.IsInitialized = False
+        AppState.IsSqlMode = False
         AddHandler _timer.Tick, AddressOf Sweep
         _timer.Start()
     End Sub

@@ -1,15 +1,14 @@
 Imports Microsoft.Win32
 Imports App.Support
-Imports TaldaTix.MCommon
 Imports TaldaTix.GlblVars
 
 Namespace TaldaTix
 Public Class FrmGiris
     Private Sub FrmGiris_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        AppState.IsBusy = False
+        AppState.IsTestMode = False
 
-        If AppState.IsBusy = False Then
+        If AppState.IsTestMode = False Then
             Text = Text & ", " & My.Application.Info.Version.ToString
         Else
             Text = "TEST APP - " & Text
@@ -64,7 +63,7 @@ Public Class FrmGiris
     End Sub
 
     ''' <summary>
-    ''' Checking this sets IsInitialized, which makes BtGiris_Click skip the ERP login and go
+    ''' Checking this sets IsSqlMode, which makes BtGiris_Click skip the ERP login and go
     ''' straight to the SQL steps. The user and password boxes are locked because they are not used
     ''' in that mode.
     ''' </summary>
@@ -72,7 +71,7 @@ Public Class FrmGiris
         Try
             If CbXMLKullan.Checked = True Then
                 LlbSQLBilgileri.Visible = True
-                AppState.IsInitialized = True
+                AppState.IsSqlMode = True
                 TxtLKul.Enabled = False
                 TxtLSifre.Enabled = False
 
@@ -99,7 +98,7 @@ Public Class FrmGiris
                 End If
             Else
                 LlbSQLBilgileri.Visible = False
-                AppState.IsInitialized = False
+                AppState.IsSqlMode = False
                 TxtLKul.Enabled = True
                 TxtLSifre.Enabled = True
             End If
@@ -117,7 +116,7 @@ Public Class FrmGiris
 
     ''' <summary>
     ''' Signs in to the ERP again. Does nothing if the user name is blank. In SQL mode
-    ''' (IsInitialized) only the serial number is refreshed. When hts is True errors appear in a
+    ''' (IsSqlMode) only the serial number is refreshed. When hts is True errors appear in a
     ''' message box; otherwise they go to the status label.
     ''' </summary>
     Private Sub LoginIlemleri(hts As Boolean)
@@ -130,7 +129,7 @@ Public Class FrmGiris
             ' An existing session is closed first so that UserLogin starts from a logged-out
             ' state.
             If InvoiceExporter.UnityApp.LoggedIn = True Then InvoiceExporter.UnityApp.UserLogout()
-            If AppState.IsInitialized = False Then
+            If AppState.IsSqlMode = False Then
                 If Not InvoiceExporter.UnityApp.Connected Then
                     If Not InvoiceExporter.UnityApp.Connect() Then
                         If hts = True Then
@@ -158,9 +157,9 @@ Public Class FrmGiris
                 End If
             End If
 
-            ' This runs even when login failed or was skipped, so versionPart always reflects the
+            ' This runs even when login failed or was skipped, so serialPart always reflects the
             ' current UnityApp.
-            InvoiceExporter.Settings.versionPart = InvoiceExporter.UnityApp.SerialNo
+            InvoiceExporter.Settings.serialPart = InvoiceExporter.UnityApp.SerialNo
 
         Catch ex As Exception
             MiscHelpers.ResetCursor()
@@ -179,7 +178,7 @@ Public Class FrmGiris
     ''' Lets the user point to logo.exe by hand. The run button is enabled only when the path
     ''' contains "logo.exe" (case-sensitive). A picked .bat file always leaves it disabled.
     ''' </summary>
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LlbLOyol.LinkClicked
+    Private Sub LlbLOyol_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LlbLOyol.LinkClicked
         DosyaAc.FileName = "logo.exe"
         DosyaAc.DefaultExt = ".exe"
         DosyaAc.Filter = "Exe Files (*.exe)|*.exe|Program Files (*.bat)|*.bat"
@@ -251,10 +250,10 @@ Public Class FrmGiris
             AppState.Settings.Yaz("DBName", InvoiceExporter.Settings.databasePart)
         End If
 
-        AppState.PendingText = ""
-        AppState.SearchText = ""
+        AppState.FirmNumber = ""
+        AppState.PeriodNumber = ""
         Dim StrK As Text.StringBuilder = New Text.StringBuilder("")
-        If AppState.IsInitialized = False Then
+        If AppState.IsSqlMode = False Then
             If TxtLKul.Text.Trim = "" Then
                 MiscHelpers.ResetCursor()
                 MiscHelpers.ShowMessage("Kullanıcıyı giriniz.", lnsTitBslk)
@@ -293,7 +292,7 @@ Public Class FrmGiris
                     Exit Sub
                 End Try
 
-                InvoiceExporter.Settings.versionPart = InvoiceExporter.UnityApp.SerialNo
+                InvoiceExporter.Settings.serialPart = InvoiceExporter.UnityApp.SerialNo
 
             Catch ex As Exception
                 MiscHelpers.ResetCursor()
@@ -323,7 +322,7 @@ Public Class FrmGiris
         End If
 
         ' The ERP user name is kept here and passed to SQL as the @UserName parameter.
-        AppState.LastQuery = TxtLKul.Text
+        AppState.UserName = TxtLKul.Text
 
         Try
 
@@ -377,7 +376,7 @@ Public Class FrmGiris
                 ' identifier. For example, ab]c becomes [ab]]c], so the name cannot end the GRANT
                 ' text early.
                 AppState.Command.Parameters.Add("@UserName", SqlDbType.VarChar)
-                AppState.Command.Parameters("@UserName").Value = AppState.LastQuery
+                AppState.Command.Parameters("@UserName").Value = AppState.UserName
 
                 AppState.QueryBuilder.AppendLine("")
                 AppState.QueryBuilder.AppendLine("-- Başarıyla --")

@@ -10,14 +10,14 @@ Partial Public Class FrmMain
 
     'Required by the Windows Form Designer
 
-    Private Sub ExportLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llbAktarimBildir.LinkClicked
+    Private Sub ReportTransferLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llbAktarimBildir.LinkClicked
         If MsgBox("Bu Numaradaki Raport Belgeleri Logo'ya aktarılacak, onaylıyor musunuz?", MsgBoxStyle.YesNo, "Aktarım Onayı") = MsgBoxResult.Yes Then
             pbIslem.Visible = True
-            _exportThread2 = New Thread(AddressOf RunExport)
-            _exportThread2.Start()
+            _reportCompleteThread = New Thread(AddressOf ReportTransferComplete)
+            _reportCompleteThread.Start()
         End If
     End Sub
-    Private Sub RunExport()
+    Private Sub ReportTransferComplete()
         MiscHelpers.ShowWaitCursor(Nothing)
         Dim sMsg As StringBuilder = New StringBuilder("")
         ' This runs on a worker thread, so controls are only touched through Invoke. The link
@@ -131,17 +131,17 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub EditDetail(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BtDetayGoster.ButtonClick
+    Private Sub ShowDetail(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles BtDetayGoster.ButtonClick
 
-        Dim Bekle As New FrmMasrafVeri
-        Bekle.TxtVeriDetay.Text = _expenseGridView.GetRowCellValue(_expenseGridView.FocusedRowHandle, "VERI").ToString
-        Bekle.TxtVeriDetay.Select(0, 0)
-        Bekle.ShowDialog(Me)
+        Dim frmVeri As New FrmMasrafVeri
+        frmVeri.TxtVeriDetay.Text = _expenseGridView.GetRowCellValue(_expenseGridView.FocusedRowHandle, "VERI").ToString
+        frmVeri.TxtVeriDetay.Select(0, 0)
+        frmVeri.ShowDialog(Me)
         ' ShowDialog does not dispose the form when it closes, so it is disposed here.
-        Bekle.Dispose()
+        frmVeri.Dispose()
     End Sub
 
-    Private Sub LoadApiKey(sender As Object, e As EventArgs) Handles BtMTLLst.Click
+    Private Sub ListApiKeys(sender As Object, e As EventArgs) Handles BtMTLLst.Click
         Dim wsLisans As New TaldaTix.wsLisans.LisansKontrolClient
         Dim dt As TaldaTix.wsLisans.dsEB.dtMTLLstDataTable = wsLisans.MTLlst(MiscHelpers.EncodeText(EncodedStrings.ReadString(16745)))
         MiscHelpers.ShowDataTableDialog("Kullanıcıya ait Microsoft API KeyLer", dt, True, Me, "", True)
@@ -151,14 +151,14 @@ Partial Public Class FrmMain
             txtApiKey.Text = AppState.Fields(0)
         End If
     End Sub
-    Private Sub StartTagThread(sender As Object, e As EventArgs) Handles BtPrjListele.Click
+    Private Sub StartTagReadThread(sender As Object, e As EventArgs) Handles BtPrjListele.Click
         ' Each click starts a new thread, and the field keeps only the latest one.
         _tagReadThread = New Thread(AddressOf TagOku)
         _tagReadThread.Start()
     End Sub
-    Private Sub StartRefreshThread(sender As Object, e As EventArgs) Handles BtPrjToTag.Click
-        _configWorkerThread = New Thread(AddressOf RefreshLoop)
-        _configWorkerThread.Start()
+    Private Sub StartTagPostThread(sender As Object, e As EventArgs) Handles BtPrjToTag.Click
+        _tagPostThread = New Thread(AddressOf PostProjectTags)
+        _tagPostThread.Start()
     End Sub
 
     'Form overrides dispose to clean up the component list.

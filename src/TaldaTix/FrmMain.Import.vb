@@ -29,7 +29,7 @@ Partial Public Class FrmMain
         Dim MyRequest As RestRequest = New RestRequest()
         Dim LogDetay As StringBuilder = New StringBuilder("")
 
-        Dim MyResponce As RestSharp.RestResponse
+        Dim MyResponse As RestSharp.RestResponse
         Me.DdgvTmp.Invoke(Sub()
                               Me.pbIslem.Value = 0
                           End Sub)
@@ -60,7 +60,7 @@ Partial Public Class FrmMain
                                        Me.txtGelenVeri.Text = ""
                                    End Sub)
             Dim cc As Integer = DgvEsleme.Rows.Count - 1
-            Dim HataSay As Integer = 0
+            Dim RaporSay As Integer = 0
             Dim l As Integer = 0
 
             Options.BaseUrl = New Uri(My.Settings.ServisAdresi)
@@ -107,10 +107,10 @@ Partial Public Class FrmMain
                 ' between each. Cells "1","2",...,"7" give 1"2"3"4"5"6"7. This text is stored
                 ' unchanged in strLB on every expense row of this mapping.
                 CariKart = DgvEsleme.Rows(i).Cells(1).Value.ToString + Chr(34)
-                AppState.PendingText = Format(Val(DgvEsleme.Rows(i).Cells(1).Value.ToString), FRSTRSQL)
+                AppState.FirmNumber = Format(Val(DgvEsleme.Rows(i).Cells(1).Value.ToString), FRSTRSQL)
 
                 CariKart = CariKart + DgvEsleme.Rows(i).Cells(3).Value.ToString + Chr(34)
-                AppState.SearchText = Format(Val(DgvEsleme.Rows(i).Cells(3).Value.ToString), FT22)
+                AppState.PeriodNumber = Format(Val(DgvEsleme.Rows(i).Cells(3).Value.ToString), FT22)
 
                 CariKart = CariKart + DgvEsleme.Rows(i).Cells(5).Value.ToString + Chr(34)
 
@@ -124,11 +124,11 @@ Partial Public Class FrmMain
 
                 ' Cell 16 holds the database name, which is bracketed before it is used in the
                 ' queries.
-                AppState.StatusText = DgvEsleme.Rows(i).Cells(16).Value.ToString
-                Dim VeriTabani As String = QuoteDbName(AppState.StatusText)
+                AppState.DatabaseName = DgvEsleme.Rows(i).Cells(16).Value.ToString
+                Dim VeriTabani As String = QuoteDbName(AppState.DatabaseName)
 
 
-                AppState.QueryBuilder.AppendLine("SELECT " + Val(AppState.PendingText).ToString + " AS LFrmNr,LOGICALREF AS Id,'Dosya Listelendi' AS Durum FROM " + VeriTabani + "..LG_" + AppState.PendingText + "_" + AppState.SearchText + "_EMFICHE")
+                AppState.QueryBuilder.AppendLine("SELECT " + Val(AppState.FirmNumber).ToString + " AS LFrmNr,LOGICALREF AS Id,'Dosya Listelendi' AS Durum FROM " + VeriTabani + "..LG_" + AppState.FirmNumber + "_" + AppState.PeriodNumber + "_EMFICHE")
                 ' "union" goes only between SELECTs, never after the last one. This test must use
                 ' the same bound as the loop, or the combined query ends with a dangling UNION.
                 ' With one mapped row, no "union" is written.
@@ -142,8 +142,8 @@ Partial Public Class FrmMain
                 _kalem = New ExpenseDataSet.dtHizmetlerDataTable()
                 SqlKomut.Clear()
                 SqlKomut.AppendLine("SELECT HRKODU,BIRIM FROM (")
-                SqlKomut.AppendLine("SELECT CODE AS HRKODU,'' AS BIRIM FROM " + VeriTabani + "..LG_" + AppState.PendingText + "_SRVCARD")
-                SqlKomut.AppendLine("UNION SELECT CODE AS HRKODU,'' AS BIRIM FROM " + VeriTabani + "..LG_" + AppState.PendingText + "_EMUHACC")
+                SqlKomut.AppendLine("SELECT CODE AS HRKODU,'' AS BIRIM FROM " + VeriTabani + "..LG_" + AppState.FirmNumber + "_SRVCARD")
+                SqlKomut.AppendLine("UNION SELECT CODE AS HRKODU,'' AS BIRIM FROM " + VeriTabani + "..LG_" + AppState.FirmNumber + "_EMUHACC")
                 SqlKomut.AppendLine(") AS T")
                 AppState.Reader = MiscHelpers.ExecuteReader(SqlKomut)
                 _kalem.Load(AppState.Reader)
@@ -166,14 +166,14 @@ Partial Public Class FrmMain
                     MyRequest.AddHeader("accept-encoding", CSTR_GZIP)
                     MyRequest.AddHeader("x-api-key", SirketKod)
 
-                    MyResponce = Await MyClient.ExecuteAsync(MyRequest)
-                    If MyResponce.StatusCode <> System.Net.HttpStatusCode.OK Then
+                    MyResponse = Await MyClient.ExecuteAsync(MyRequest)
+                    If MyResponse.StatusCode <> System.Net.HttpStatusCode.OK Then
                         LogDetay.Clear()
                         LogDetay.AppendLine("Liste Alınamadı")
-                        LogDetay.AppendLine(MyResponce.StatusCode.ToString())
-                        LogDetay.AppendLine(MyResponce.ResponseStatus.ToString())
-                        LogDetay.AppendLine(MyResponce.StatusDescription)
-                        LogDetay.AppendLine(MyResponce.Content)
+                        LogDetay.AppendLine(MyResponse.StatusCode.ToString())
+                        LogDetay.AppendLine(MyResponse.ResponseStatus.ToString())
+                        LogDetay.AppendLine(MyResponse.StatusDescription)
+                        LogDetay.AppendLine(MyResponse.Content)
                         MiscHelpers.ResetCursor()
                         MiscHelpers.ShowMessage(LogDetay.ToString(), LOG_HATA)
 
@@ -192,7 +192,7 @@ Partial Public Class FrmMain
                     End If
 
 
-                    ApiResponse = MyResponce.Content
+                    ApiResponse = MyResponse.Content
 
                     If Me.cbGelenVeri.Checked Then
                         Me.txtGelenVeri.Invoke(Sub()
@@ -202,10 +202,10 @@ Partial Public Class FrmMain
 
                     RaporJson = JsonConvert.DeserializeObject(Of ExpenseModels.MrListe)(ApiResponse, AppState.ErrorSerializerSettings)
 
-                    ' HataSay holds the number of reports in the list and is used only as the
+                    ' RaporSay holds the number of reports in the list and is used only as the
                     ' total in the progress text.
-                    HataSay = RaporJson.reports.Count()
-                    If Me.cbAra.Checked And HataSay > 0 Then
+                    RaporSay = RaporJson.reports.Count()
+                    If Me.cbAra.Checked And RaporSay > 0 Then
                         minx = CInt(Me.txtBas.Text) - 1
                         maxx = CInt(Me.txtBit.Text) - 1
                     Else
@@ -236,22 +236,22 @@ Partial Public Class FrmMain
                 End If
                 For l = minx To maxx
 
-                    Me.UpdateProgressLabel("Sıra:" + (l + 1).ToString + "/" + HataSay.ToString + " (" + (i + 1).ToString + "/" + cc.ToString + ")")
+                    Me.UpdateProgressLabel("Sıra:" + (l + 1).ToString + "/" + RaporSay.ToString + " (" + (i + 1).ToString + "/" + cc.ToString + ")")
 
                     rapor = RaporJson.reports(l)
                     Try
 
                         MyRequest.Resource = "/19/documents/reports/" + RaporJson.reports(l).ToString
 
-                        MyResponce = Await MyClient.GetAsync(MyRequest)
-                        If MyResponce.StatusCode <> System.Net.HttpStatusCode.OK Then
+                        MyResponse = Await MyClient.GetAsync(MyRequest)
+                        If MyResponse.StatusCode <> System.Net.HttpStatusCode.OK Then
                             LogDetay.Clear()
                             LogDetay.AppendLine("Liste Alınamadı")
                             LogDetay.AppendLine("Sira:" & rapor.ToString)
-                            LogDetay.AppendLine(MyResponce.StatusCode.ToString())
-                            LogDetay.AppendLine(MyResponce.ResponseStatus.ToString())
-                            LogDetay.AppendLine(MyResponce.StatusDescription)
-                            LogDetay.AppendLine(MyResponce.Content)
+                            LogDetay.AppendLine(MyResponse.StatusCode.ToString())
+                            LogDetay.AppendLine(MyResponse.ResponseStatus.ToString())
+                            LogDetay.AppendLine(MyResponse.StatusDescription)
+                            LogDetay.AppendLine(MyResponse.Content)
 
                             MiscHelpers.ResetCursor()
                             MiscHelpers.ShowMessage(LogDetay.ToString(), LOG_HATA)
@@ -270,7 +270,7 @@ Partial Public Class FrmMain
                             Exit Sub
                         End If
 
-                        ApiResponse = MyResponce.Content
+                        ApiResponse = MyResponse.Content
 
                         If Me.cbGelenVeri.Checked Then
                             Me.txtGelenVeri.Invoke(Sub()

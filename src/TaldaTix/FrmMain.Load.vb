@@ -11,20 +11,20 @@ Partial Public Class FrmMain
 
     ReadOnly _syncLock As New Object
     Dim _fetchThread As New Threading.Thread(AddressOf RunImportAsync)
-    Dim _exportThread2 As New Threading.Thread(AddressOf RunExport)
+    Dim _reportCompleteThread As New Threading.Thread(AddressOf ReportTransferComplete)
     Dim _projectListTable As New ExpenseDataSet.dtPrjLstDataTable
     Dim _tagReadThread As New Threading.Thread(AddressOf TagOku)
-    Dim _configWorkerThread As New Threading.Thread(AddressOf RefreshLoop)
+    Dim _tagPostThread As New Threading.Thread(AddressOf PostProjectTags)
 
     Public Sub New()
         InitializeComponent()
     End Sub
 
     Private Sub FrmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' The list button is shown only in busy mode.
-        BtMTLLst.Visible = AppState.IsBusy
+        ' The list button is shown only in test mode.
+        BtMTLLst.Visible = AppState.IsTestMode
 
-        If Not AppState.IsBusy Then
+        If Not AppState.IsTestMode Then
             Text &= EncodedStrings.ReadString(2157) & My.Application.Info.Version.ToString
             _isLogoMode = False
         Else
@@ -33,7 +33,7 @@ Partial Public Class FrmMain
         End If
 
 
-        If AppState.IsInitialized Then BtAktar.Text = EncodedStrings.ReadString(5397)
+        If AppState.IsSqlMode Then BtAktar.Text = EncodedStrings.ReadString(5397)
 
         ' These settings are process-wide and must be in place before any web request. Every
         ' connection is forced to TLS 1.2 and sends its body without waiting for a 100-Continue
@@ -44,7 +44,7 @@ Partial Public Class FrmMain
         Try
             MiscHelpers.ShowWaitCursor(Nothing)
             AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), Data.SqlDbType.VarChar)
-            AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.LastQuery
+            AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.UserName
             AppState.QueryBuilder.Clear()
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(2289))
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(5420))
@@ -104,7 +104,7 @@ Partial Public Class FrmMain
             AppState.QueryBuilder.Clear()
 
             AppState.Command.Parameters.Add(EncodedStrings.ReadString(4857), Data.SqlDbType.VarChar)
-            AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.LastQuery
+            AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.UserName
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(2289))
             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(5633))
             AppState.Reader = MiscHelpers.ExecuteReader(AppState.QueryBuilder)
@@ -139,10 +139,10 @@ Partial Public Class FrmMain
             AppState.Reader.Close()
             ' Closing reads this thread. If loading fails before this point, it is still Nothing,
             ' and the Try around it in Closing absorbs the resulting exception.
-            If AppState.IsInitialized Then
-                _exportThread = New Threading.Thread(AddressOf AktarMandaToLogo)
+            If AppState.IsSqlMode Then
+                _transferThread = New Threading.Thread(AddressOf AktarMandaToLogo)
             Else
-                _exportThread = New Threading.Thread(AddressOf Aktar)
+                _transferThread = New Threading.Thread(AddressOf Aktar)
             End If
 
             Dim strVars = AppState.Settings.Oku(EncodedStrings.ReadString(5909))
@@ -199,11 +199,11 @@ Partial Public Class FrmMain
         Catch ex As Exception
         End Try
         Try
-            If _exportThread.IsAlive Then _exportThread.Abort()
+            If _transferThread.IsAlive Then _transferThread.Abort()
         Catch ex As Exception
         End Try
         Try
-            If _exportThread2.IsAlive Then _exportThread2.Abort()
+            If _reportCompleteThread.IsAlive Then _reportCompleteThread.Abort()
         Catch ex As Exception
         End Try
         Try

@@ -106,26 +106,26 @@ Partial Public Class FrmMain
                         If DgvEsleme.Rows(rowIndex).Cells(1).Value = "" Then
                             MiscHelpers.ShowMessage(EncodedStrings.ReadString(6273), EncodedStrings.ReadString(2286))
                         Else
-                            ' PendingText is shared state. It holds the column 1 code in the given
+                            ' FirmNumber is shared state. It holds the column 1 code in the given
                             ' format only while this query is built, and it is reset once the
                             ' picker closes.
-                            AppState.PendingText = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
-                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7129) & AppState.PendingText & EncodedStrings.ReadString(7250))
+                            AppState.FirmNumber = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
+                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7129) & AppState.FirmNumber & EncodedStrings.ReadString(7250))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(7349), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(6867), "")
                             If AppState.ListLoaded = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(9).Value = AppState.Fields(1)
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(9).Value = ""
                             End If
-                            AppState.PendingText = ""
+                            AppState.FirmNumber = ""
                         End If
 
                     Case 12
                         If DgvEsleme.Rows(rowIndex).Cells(1).Value = "" Then
                             MiscHelpers.ShowMessage(EncodedStrings.ReadString(6273), EncodedStrings.ReadString(2286))
                         Else
-                            AppState.PendingText = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
-                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7364) & AppState.PendingText & EncodedStrings.ReadString(7500))
+                            AppState.FirmNumber = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
+                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7364) & AppState.FirmNumber & EncodedStrings.ReadString(7500))
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7613))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(7640), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(7655), "")
                             If AppState.ListLoaded = True Then
@@ -134,7 +134,7 @@ Partial Public Class FrmMain
                                 DgvEsleme.Rows(rowIndex).Cells(11).Value = ""
                             End If
 
-                            AppState.PendingText = ""
+                            AppState.FirmNumber = ""
 
                         End If
 
@@ -143,14 +143,14 @@ Partial Public Class FrmMain
                         If DgvEsleme.Rows(rowIndex).Cells(1).Value = "" Then
                             MiscHelpers.ShowMessage(EncodedStrings.ReadString(6273), EncodedStrings.ReadString(2286))
                         Else
-                            AppState.PendingText = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
+                            AppState.FirmNumber = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
                             ' Column 16 is set by the column 2 picker. CStr turns a Nothing cell
                             ' into "", so an unset column 16 adds an empty value to both lines
                             ' below.
-                            AppState.StatusText = CStr(DgvEsleme.Rows(rowIndex).Cells(16).Value)
+                            AppState.DatabaseName = CStr(DgvEsleme.Rows(rowIndex).Cells(16).Value)
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7670))
-                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7854) & AppState.StatusText & EncodedStrings.ReadString(7865) & AppState.PendingText & EncodedStrings.ReadString(7872))
-                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7929) & AppState.StatusText & EncodedStrings.ReadString(7865) & AppState.PendingText & EncodedStrings.ReadString(7962))
+                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7854) & AppState.DatabaseName & EncodedStrings.ReadString(7865) & AppState.FirmNumber & EncodedStrings.ReadString(7872))
+                            AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7929) & AppState.DatabaseName & EncodedStrings.ReadString(7865) & AppState.FirmNumber & EncodedStrings.ReadString(7962))
 
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(8126))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(8237), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(8270), "")
@@ -167,8 +167,8 @@ Partial Public Class FrmMain
 
                             ' Both shared values are cleared so that no other handler builds its
                             ' query from this row's data.
-                            AppState.PendingText = ""
-                            AppState.StatusText = ""
+                            AppState.FirmNumber = ""
+                            AppState.DatabaseName = ""
                         End If
 
 

@@ -11,9 +11,9 @@ Namespace TaldaTix
         Private Async Sub TagOku()
 
             MiscHelpers.ShowWaitCursor(Nothing)
-            BtPrjListele.Invoke(New CompletionHandler(AddressOf PrepareProjectListButton))
+            BtPrjListele.Invoke(New CompletionHandler(AddressOf DisableListButton))
             ProjectGrid.Invoke(New CompletionHandler(AddressOf FitProjectGridColumns))
-            ProjectGrid.Invoke(New CompletionHandler(AddressOf PrepareProjectGrid))
+            ProjectGrid.Invoke(New CompletionHandler(AddressOf UnbindProjectGrid))
             Dim sExp As String = ""
             ' The key is read on the UI thread before it is sent as the ApiKey header.
             txtApiKey.Invoke(New CompletionHandler(Sub()
@@ -47,7 +47,7 @@ Namespace TaldaTix
                     sData.AppendLine(r.ResponseStatus.ToString)
                     sData.AppendLine(r.StatusDescription)
                     sData.AppendLine(r.Content)
-                    BtPrjListele.Invoke(New CompletionHandler(AddressOf RestoreListButtonAfterHttpError))
+                    BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
                     MiscHelpers.ResetCursor()
                     MiscHelpers.ShowMessage(sData.ToString, Application.ProductName)
                     Exit Try
@@ -55,7 +55,7 @@ Namespace TaldaTix
                 ' An empty body is reported as no projects rather than parsed.
                 If r.Content = "" Then
 
-                    BtPrjListele.Invoke(New CompletionHandler(AddressOf RestoreListButtonAfterEmptyResponse))
+                    BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
                     MiscHelpers.ResetCursor()
                     MiscHelpers.ShowMessage("Proje Bulunamadı!", Application.ProductName)
                     Exit Try
@@ -69,15 +69,15 @@ Namespace TaldaTix
 
                     ' The description is column 1 padded to three digits, e.g. "7" becomes "007";
                     ' non-numeric text gives "000".
-                    AppState.PendingText = Format(Val(DgvEsleme.Rows(i).Cells(1).Value.ToString), "000")
-                    AppState.StatusText = DgvEsleme.Rows(i).Cells(16).Value.ToString
+                    AppState.FirmNumber = Format(Val(DgvEsleme.Rows(i).Cells(1).Value.ToString), FRSTRSQL)
+                    AppState.DatabaseName = DgvEsleme.Rows(i).Cells(16).Value.ToString
 
                     AppState.QueryBuilder.Clear()
                     AppState.QueryBuilder.AppendLine("select ")
 
                     ' Single quotes are doubled so the grid text stays inside the SQL string
                     ' literal.
-                    AppState.QueryBuilder.AppendLine("'" & Replace(AppState.StatusText, "'", "''") & "' as KOD,'" & Replace(AppState.PendingText, "'", "''") & "' as ACIKLAMA")
+                    AppState.QueryBuilder.AppendLine("'" & Replace(AppState.DatabaseName, "'", "''") & "' as KOD,'" & Replace(AppState.FirmNumber, "'", "''") & "' as ACIKLAMA")
 
                     ' RDB$DATABASE always has exactly one row, so each select contributes one row
                     ' per grid line.
@@ -111,10 +111,10 @@ Namespace TaldaTix
                 Next
                 ProjectGrid.Invoke(New CompletionHandler(AddressOf BindProjectGrid))
                 MiscHelpers.ResetCursor()
-                BtPrjListele.Invoke(New CompletionHandler(AddressOf RestoreListButtonAfterLoad))
+                BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
             Catch ex As Exception
                 MiscHelpers.ResetCursor()
-                BtPrjListele.Invoke(New CompletionHandler(AddressOf RestoreListButtonAfterException))
+                BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
                 sData.Clear()
                 sData.AppendLine(ex.Message)
                 If Not IsNothing(ex.InnerException) Then

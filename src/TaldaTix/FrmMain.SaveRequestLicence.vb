@@ -43,7 +43,7 @@ Partial Public Class FrmMain
 
             AppState.Command.Parameters(EncodedStrings.ReadString(8391)).Value = EncodedStrings.ReadString(5594)
             AppState.Command.Parameters(EncodedStrings.ReadString(8398)).Value = txtApiKey.Text
-            AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.LastQuery
+            AppState.Command.Parameters(EncodedStrings.ReadString(4857)).Value = AppState.UserName
 
 
             AppState.QueryBuilder.Clear()
@@ -329,9 +329,9 @@ Partial Public Class FrmMain
     Private Sub UpdateProgressLabel(ByVal sDesc As String)
 
         Me.Invoke(New CompletionHandler(AddressOf ShowBusyLabel))
-        lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelText))
+        lbPBYaz.Invoke(New CompletionHandler(AddressOf RefreshLabel))
         lbPBYaz.Invoke(New CompletionHandler(Sub() lbPBYaz.Text = sDesc))
-        lbPBYaz.Invoke(New CompletionHandler(AddressOf ReadLabelState))
+        lbPBYaz.Invoke(New CompletionHandler(AddressOf RefreshProgressBar))
 
 
     End Sub

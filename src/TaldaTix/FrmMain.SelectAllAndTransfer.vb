@@ -6,7 +6,7 @@ Namespace TaldaTix
 Partial Public Class FrmMain
     Inherits Form
 
-    Private Sub MarkAllRowsSecured(sender As Object, e As EventArgs) Handles mnuHepsiniSec.Click
+    Private Sub SelectAllRows(sender As Object, e As EventArgs) Handles mnuHepsiniSec.Click
         Select Case cmsMenu.SourceControl.Name
             Case EncodedStrings.ReadString(9214)
                 Dim row As ExpenseDataSet.dtMasraflarRow() = _expenseTable.Select(EncodedStrings.ReadString(9240))
@@ -14,7 +14,7 @@ Partial Public Class FrmMain
                     row(i).SEC = True
                 Next
                 ' Leaves before the Invoke below, so only the second named control reaches
-                ' CIkAyarla.
+                ' SelectAllProjects.
                 Exit Sub
 
             Case EncodedStrings.ReadString(9229)
@@ -22,20 +22,20 @@ Partial Public Class FrmMain
             Case Else
                 Exit Sub
         End Select
-        ProjectGrid.Invoke(New CompletionHandler(AddressOf CIkAyarla))
+        ProjectGrid.Invoke(New CompletionHandler(AddressOf SelectAllProjects))
     End Sub
 
 
-    Private Sub StartBackgroundWork(sender As Object, e As EventArgs) Handles BtAktar.Click
+    Private Sub StartTransfer(sender As Object, e As EventArgs) Handles BtAktar.Click
         ' Shown on the UI thread before the transfer starts on its own thread.
         pbIslem.Visible = True
         ' The flag picks which transfer routine the new thread runs.
-        If AppState.IsInitialized Then
-            _exportThread = New Threading.Thread(AddressOf AktarMandaToLogo)
+        If AppState.IsSqlMode Then
+            _transferThread = New Threading.Thread(AddressOf AktarMandaToLogo)
         Else
-            _exportThread = New Threading.Thread(AddressOf Aktar)
+            _transferThread = New Threading.Thread(AddressOf Aktar)
         End If
-        _exportThread.Start()
+        _transferThread.Start()
     End Sub
 
 #Region "fonk"
@@ -64,11 +64,11 @@ Partial Public Class FrmMain
                 If Val(AppState.Reader(0)) = 1 Then
                     ' Reset so text from an earlier call never reaches this query when column 3 is
                     ' empty.
-                    AppState.StatusText = ""
+                    AppState.DatabaseName = ""
                     If AppState.Reader(3).ToString() <> "" Then
-                        AppState.StatusText = EncodedStrings.ReadString(5362) & AppState.Reader(3).ToString() & EncodedStrings.ReadString(6266)
+                        AppState.DatabaseName = EncodedStrings.ReadString(5362) & AppState.Reader(3).ToString() & EncodedStrings.ReadString(6266)
                     End If
-                    AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7854) & AppState.StatusText & EncodedStrings.ReadString(9670) & Format(ExtkivreId, EncodedStrings.ReadString(7122)) & EncodedStrings.ReadString(9695))
+                    AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7854) & AppState.DatabaseName & EncodedStrings.ReadString(9670) & Format(ExtkivreId, EncodedStrings.ReadString(7122)) & EncodedStrings.ReadString(9695))
                 Else
                     AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(9722))
                 End If

@@ -1,5 +1,4 @@
 Imports System.ServiceModel
-Imports TaldaTix.Service
 
 Imports Newtonsoft.Json
 Imports RestSharp
@@ -19,7 +18,7 @@ Partial Public Class FrmMain
     ''' Async Sub exceptions cannot be observed by the caller, so every failure is caught and shown
     ''' inside this handler.
     ''' </summary>
-    Private Async Sub RefreshLoop()
+    Private Async Sub PostProjectTags()
         Dim sb1 As New StringBuilder("")
         MiscHelpers.ShowWaitCursor(Nothing)
         BtPrjToTag.Invoke(Sub() StsBarYaz("Projeler Okunuyor."))
@@ -60,7 +59,7 @@ Partial Public Class FrmMain
 
             ' Only status 200 counts as success. Any other code shows the full reply and skips the
             ' reload.
-            If response.StatusCode <> 200 Then
+            If response.StatusCode <> System.Net.HttpStatusCode.OK Then
                 sb1.Clear()
                 sb1.AppendLine("Tagleme Sırasında Hata Oluştu Servis mudahale edilmiş olabilir.")
                 sb1.AppendLine(response.StatusCode.ToString())
@@ -86,7 +85,7 @@ Partial Public Class FrmMain
             BtPrjToTag.Invoke(Sub() StsBarYaz("Projeler Tag İşlemi Başarı ile gerçekleştirildi."))
             MiscHelpers.ResetCursor()
 
-            BtPrjListele.Invoke(Sub() StartTagThread(Nothing, Nothing))
+            BtPrjListele.Invoke(Sub() StartTagReadThread(Nothing, Nothing))
         Catch ex As Exception
             MiscHelpers.ResetCursor()
             BtPrjToTag.Invoke(Sub() StsBarYaz("Tagleme Yapılmadı"))

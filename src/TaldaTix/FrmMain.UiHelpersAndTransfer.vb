@@ -13,11 +13,11 @@ Partial Public Class FrmMain
         lbPBYaz.Visible = True
     End Sub
 
-    Private Sub ReadLabelText()
+    Private Sub RefreshLabel()
         lbPBYaz.Refresh()
     End Sub
 
-    Private Sub ReadLabelState()
+    Private Sub RefreshProgressBar()
         pbIslem.Refresh()
     End Sub
 
@@ -25,7 +25,7 @@ Partial Public Class FrmMain
         lbPBYaz.Text = sText
     End Sub
 
-    Private Sub PrepareProjectListButton()
+    Private Sub DisableListButton()
         BtPrjListele.Enabled = False
     End Sub
 
@@ -33,7 +33,7 @@ Partial Public Class FrmMain
         colACIKLAMA.Width = ProjectGrid.Width - colSEC1.Width - colKOD.Width
     End Sub
 
-    Private Sub PrepareProjectGrid()
+    Private Sub UnbindProjectGrid()
         ProjectGrid.DataSource = Nothing
     End Sub
 
@@ -45,23 +45,11 @@ Partial Public Class FrmMain
         ProjectGrid.DataSource = _projectListTable
     End Sub
 
-    Private Sub RestoreListButtonAfterHttpError()
+    Private Sub EnableListButton()
         BtPrjListele.Enabled = True
     End Sub
 
-    Private Sub RestoreListButtonAfterEmptyResponse()
-        BtPrjListele.Enabled = True
-    End Sub
-
-    Private Sub RestoreListButtonAfterLoad()
-        BtPrjListele.Enabled = True
-    End Sub
-
-    Private Sub RestoreListButtonAfterException()
-        BtPrjListele.Enabled = True
-    End Sub
-
-    Private Sub CIkAyarla()
+    Private Sub SelectAllProjects()
         For Each row As ExpenseDataSet.dtPrjLstRow In _projectListTable
             row.SEC = True
         Next

@@ -18,7 +18,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Dim _lastResponseText As String
 
-    Dim _exportThread As Thread
+    Dim _transferThread As Thread
 
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer

@@ -12,13 +12,13 @@ Module AppState
     ''' before each helper call, which clears them afterwards.
     ''' </summary>
     Public Reader As SqlDataReader
-    Public PendingText As String
-    Public SearchText As String
+    Public FirmNumber As String
+    Public PeriodNumber As String
     Public ColumnWidths() As String
     Public Fields() As String
-    Public IsBusy As Boolean = False
+    Public IsTestMode As Boolean = False
     Public BaseDirectory As String = AppDomain.CurrentDomain.BaseDirectory
-    Public IsInitialized As Boolean = False
+    Public IsSqlMode As Boolean = False
     Public ExportFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & EncodedStrings.ReadString(29320)
     Public Settings As TaldaTix.Ayarlar = New TaldaTix.Ayarlar
     Public Connection As SqlConnection = New SqlConnection
@@ -28,12 +28,12 @@ Module AppState
     Public IsConnectionOpen As Boolean = False
     Public QueryBuilder As StringBuilder = New StringBuilder("")
     Public Command As SqlCommand = New SqlCommand
-    Public StatusText As String = ""
+    Public DatabaseName As String = ""
     Public IsUpdating As Boolean = False
     Public IsModified As Boolean = False
     Public ListLoaded As Boolean = False
     Public KeepOpen As Boolean = False
-    Public LastQuery As String = ""
+    Public UserName As String = ""
     ''' <summary>
     ''' Built from the assembly name and placed inside the connection string by the query helpers.
     ''' </summary>

@@ -371,7 +371,7 @@ Module InvoiceExporter
         Dim ownerPart As String
         Dim extraPart1 As Integer
         Dim extraPart2 As String
-        Dim versionPart As String
+        Dim serialPart As String
     End Structure
 End Module
 End Namespace
