@@ -31,8 +31,8 @@ Partial Public Class ExpenseDataSet
     Public Sub New()
         MyBase.New
         Me.BeginInit
-        Me.InitializeSchema
-        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.OnTablesChanged
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
         AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
         AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
         Me.EndInit
@@ -43,8 +43,8 @@ Partial Public Class ExpenseDataSet
     Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
         MyBase.New(info, context, false)
         If (Me.IsBinarySerialized(info, context) = true) Then
-            Me.InitTableBindings(false)
-            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.OnTablesChanged
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
             AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
             AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
             Return
@@ -75,12 +75,12 @@ Partial Public Class ExpenseDataSet
             Me.CaseSensitive = ds.CaseSensitive
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
-            Me.InitTableBindings
+            Me.InitVars
         Else
             Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
         End If
         Me.GetSerializationData(info, context)
-        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.OnTablesChanged
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
         AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
         AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class ExpenseDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Protected Overrides Sub InitializeDerivedDataSet()
         Me.BeginInit
-        Me.InitializeSchema
+        Me.InitClass
         Me.EndInit
     End Sub
     
@@ -178,7 +178,7 @@ Partial Public Class ExpenseDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As ExpenseDataSet = CType(MyBase.Clone,ExpenseDataSet)
-        cln.InitTableBindings
+        cln.InitVars
         cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
     End Function
@@ -224,10 +224,10 @@ Partial Public Class ExpenseDataSet
             Me.CaseSensitive = ds.CaseSensitive
             Me.EnforceConstraints = ds.EnforceConstraints
             Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
-            Me.InitTableBindings
+            Me.InitVars
         Else
             Me.ReadXml(reader)
-            Me.InitTableBindings
+            Me.InitVars
         End If
     End Sub
     
@@ -242,28 +242,28 @@ Partial Public Class ExpenseDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Overloads Sub InitTableBindings()
-        Me.InitTableBindings(true)
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Overloads Sub InitTableBindings(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tabledtMasraflar = CType(MyBase.Tables("dtMasraflar"),dtMasraflarDataTable)
         If (initTable = true) Then
             If (Not (Me.tabledtMasraflar) Is Nothing) Then
-                Me.tabledtMasraflar.InitializeColumns
+                Me.tabledtMasraflar.InitVars
             End If
         End If
         Me.tabledtLFtListe = CType(MyBase.Tables("dtLFtListe"),dtLFtListeDataTable)
         If ((initTable = true)  _
                     AndAlso (Not (Me.tabledtLFtListe) Is Nothing)) Then
-            Me.tabledtLFtListe.InitColumns
+            Me.tabledtLFtListe.InitVars
         End If
         Me.tabledtHizmetler = CType(MyBase.Tables("dtHizmetler"),dtHizmetlerDataTable)
         If ((initTable = true)  _
                     AndAlso (Not (Me.tabledtHizmetler) Is Nothing)) Then
-            Me.tabledtHizmetler.InitColumns
+            Me.tabledtHizmetler.InitVars
         End If
         Me.tabledtMLEsle = CType(MyBase.Tables("dtMLEsle"),dtMLEsleDataTable)
         If ((initTable = true)  _
@@ -279,7 +279,7 @@ Partial Public Class ExpenseDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Sub InitializeSchema()
+    Private Sub InitClass()
         Me.DataSetName = "dsEb"
         Me.Prefix = ""
         Me.Namespace = "http://tempuri.org/dsEb.xsd"
@@ -299,39 +299,39 @@ Partial Public Class ExpenseDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function HasPendingChanges() As Boolean
+    Private Function ShouldSerializedtMasraflar() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function HasCustomMappings() As Boolean
+    Private Function ShouldSerializedtLFtListe() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function IsReadOnlyMode() As Boolean
+    Private Function ShouldSerializedtHizmetler() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function AllowsRemoteMerge() As Boolean
+    Private Function ShouldSerializedtMLEsle() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function HasDeferredLoad() As Boolean
+    Private Function ShouldSerializedtPrjLst() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Sub OnTablesChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
         If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
-            Me.InitTableBindings
+            Me.InitVars
         End If
     End Sub
     
@@ -509,7 +509,7 @@ Partial Public Class ExpenseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitializeColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -35,7 +35,7 @@ Partial Public Class ExpenseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dtLFtListeDataTable = CType(MyBase.Clone,dtLFtListeDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -47,14 +47,14 @@ Partial Public Class ExpenseDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnNR = MyBase.Columns("NR")
             Me.columnSPECODE = MyBase.Columns("SPECODE")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Private Sub BuildColumns()
+        Private Sub InitClass()
             Me.columnNR = New Global.System.Data.DataColumn("NR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNR)
             Me.columnSPECODE = New Global.System.Data.DataColumn("SPECODE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -206,7 +206,7 @@ Partial Public Class ExpenseDataSet
             MyBase.New
             Me.TableName = "dtHizmetler"
             Me.BeginInit
-            Me.BuildColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -232,7 +232,7 @@ Partial Public Class ExpenseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -300,7 +300,7 @@ Partial Public Class ExpenseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dtHizmetlerDataTable = CType(MyBase.Clone,dtHizmetlerDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -312,14 +312,14 @@ Partial Public Class ExpenseDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnKOD = MyBase.Columns("KOD")
             Me.columnBIRIM = MyBase.Columns("BIRIM")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Private Sub BuildColumns()
+        Private Sub InitClass()
             Me.columnKOD = New Global.System.Data.DataColumn("KOD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKOD)
             Me.columnBIRIM = New Global.System.Data.DataColumn("BIRIM", GetType(String), Nothing, Global.System.Data.MappingType.Element)

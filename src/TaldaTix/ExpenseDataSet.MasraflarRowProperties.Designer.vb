@@ -13,13 +13,13 @@ Partial Public Class ExpenseDataSet
         Public Property CreateDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.CreateDateColumn),Date)
+                    Return CType(Me(Me.tabledtMasraflar.CreateDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33090), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.CreateDateColumn) = value
+                Me(Me.tabledtMasraflar.CreateDateColumn) = value
             End Set
         End Property
         
@@ -28,13 +28,13 @@ Partial Public Class ExpenseDataSet
         Public Property Amount() As Double
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.AmountColumn),Double)
+                    Return CType(Me(Me.tabledtMasraflar.AmountColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33226), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.AmountColumn) = value
+                Me(Me.tabledtMasraflar.AmountColumn) = value
             End Set
         End Property
         
@@ -43,13 +43,13 @@ Partial Public Class ExpenseDataSet
         Public Property TaxPercentage() As Double
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.TaxPercentageColumn),Double)
+                    Return CType(Me(Me.tabledtMasraflar.TaxPercentageColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33353), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.TaxPercentageColumn) = value
+                Me(Me.tabledtMasraflar.TaxPercentageColumn) = value
             End Set
         End Property
         
@@ -60,11 +60,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsTaxPercentageCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.TaxPercentageCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.TaxPercentageCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.TaxPercentageCodeColumn) = value
+                Me(Me.tabledtMasraflar.TaxPercentageCodeColumn) = value
             End Set
         End Property
         
@@ -75,11 +75,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsPersonnelCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.PersonnelCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.PersonnelCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.PersonnelCodeColumn) = value
+                Me(Me.tabledtMasraflar.PersonnelCodeColumn) = value
             End Set
         End Property
         
@@ -90,11 +90,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsExpenseTypeCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.ExpenseTypeCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.ExpenseTypeCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.ExpenseTypeCodeColumn) = value
+                Me(Me.tabledtMasraflar.ExpenseTypeCodeColumn) = value
             End Set
         End Property
         
@@ -103,13 +103,13 @@ Partial Public Class ExpenseDataSet
         Public Property SubcompanyId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.SubcompanyIdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.SubcompanyIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33495), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.SubcompanyIdColumn) = value
+                Me(Me.tabledtMasraflar.SubcompanyIdColumn) = value
             End Set
         End Property
         
@@ -118,13 +118,13 @@ Partial Public Class ExpenseDataSet
         Public Property ReceiptId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.ReceiptIdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.ReceiptIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33635), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.ReceiptIdColumn) = value
+                Me(Me.tabledtMasraflar.ReceiptIdColumn) = value
             End Set
         End Property
         
@@ -135,11 +135,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsReceiptNumberNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.ReceiptNumberColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.ReceiptNumberColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.ReceiptNumberColumn) = value
+                Me(Me.tabledtMasraflar.ReceiptNumberColumn) = value
             End Set
         End Property
         
@@ -150,11 +150,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsSubcompanyCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.SubcompanyCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.SubcompanyCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.SubcompanyCodeColumn) = value
+                Me(Me.tabledtMasraflar.SubcompanyCodeColumn) = value
             End Set
         End Property
         
@@ -163,13 +163,13 @@ Partial Public Class ExpenseDataSet
         Public Property TaxAmount() As Double
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.TaxAmountColumn),Double)
+                    Return CType(Me(Me.tabledtMasraflar.TaxAmountColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33769), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.TaxAmountColumn) = value
+                Me(Me.tabledtMasraflar.TaxAmountColumn) = value
             End Set
         End Property
         
@@ -178,13 +178,13 @@ Partial Public Class ExpenseDataSet
         Public Property ExpenseTypeId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.ExpenseTypeIdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.ExpenseTypeIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(33903), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.ExpenseTypeIdColumn) = value
+                Me(Me.tabledtMasraflar.ExpenseTypeIdColumn) = value
             End Set
         End Property
         
@@ -195,11 +195,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsIntegrationCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.IntegrationCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.IntegrationCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.IntegrationCodeColumn) = value
+                Me(Me.tabledtMasraflar.IntegrationCodeColumn) = value
             End Set
         End Property
         
@@ -210,11 +210,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsNoteNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.NoteColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.NoteColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.NoteColumn) = value
+                Me(Me.tabledtMasraflar.NoteColumn) = value
             End Set
         End Property
         
@@ -225,11 +225,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsImageURLNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.ImageURLColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.ImageURLColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.ImageURLColumn) = value
+                Me(Me.tabledtMasraflar.ImageURLColumn) = value
             End Set
         End Property
         
@@ -240,11 +240,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsMerchantNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.MerchantColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.MerchantColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.MerchantColumn) = value
+                Me(Me.tabledtMasraflar.MerchantColumn) = value
             End Set
         End Property
         
@@ -255,11 +255,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsAccountCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.AccountCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.AccountCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.AccountCodeColumn) = value
+                Me(Me.tabledtMasraflar.AccountCodeColumn) = value
             End Set
         End Property
         
@@ -270,11 +270,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsTaxAccountCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.TaxAccountCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.TaxAccountCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.TaxAccountCodeColumn) = value
+                Me(Me.tabledtMasraflar.TaxAccountCodeColumn) = value
             End Set
         End Property
         
@@ -285,11 +285,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsBirimNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.BirimColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.BirimColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.BirimColumn) = value
+                Me(Me.tabledtMasraflar.BirimColumn) = value
             End Set
         End Property
         
@@ -300,11 +300,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsDurumNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.DurumColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.DurumColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.DurumColumn) = value
+                Me(Me.tabledtMasraflar.DurumColumn) = value
             End Set
         End Property
         
@@ -315,11 +315,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsUserOHPCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.UserOHPCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.UserOHPCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.UserOHPCodeColumn) = value
+                Me(Me.tabledtMasraflar.UserOHPCodeColumn) = value
             End Set
         End Property
         
@@ -330,11 +330,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsUserArpCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.UserArpCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.UserArpCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.UserArpCodeColumn) = value
+                Me(Me.tabledtMasraflar.UserArpCodeColumn) = value
             End Set
         End Property
         
@@ -345,11 +345,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsTaxAccoundCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.TaxAccoundCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.TaxAccoundCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.TaxAccoundCodeColumn) = value
+                Me(Me.tabledtMasraflar.TaxAccoundCodeColumn) = value
             End Set
         End Property
         
@@ -358,13 +358,13 @@ Partial Public Class ExpenseDataSet
         Public Property TagCode() As String
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.TagCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.TagCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(34045), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.TagCodeColumn) = value
+                Me(Me.tabledtMasraflar.TagCodeColumn) = value
             End Set
         End Property
         
@@ -375,11 +375,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsTagNameNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.TagNameColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.TagNameColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.TagNameColumn) = value
+                Me(Me.tabledtMasraflar.TagNameColumn) = value
             End Set
         End Property
         
@@ -390,11 +390,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsCustomCodeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.CustomCodeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.CustomCodeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.CustomCodeColumn) = value
+                Me(Me.tabledtMasraflar.CustomCodeColumn) = value
             End Set
         End Property
         
@@ -403,13 +403,13 @@ Partial Public Class ExpenseDataSet
         Public Property PaymentMethodType() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.PaymentMethodTypeColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.PaymentMethodTypeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(34175), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.PaymentMethodTypeColumn) = value
+                Me(Me.tabledtMasraflar.PaymentMethodTypeColumn) = value
             End Set
         End Property
         
@@ -418,170 +418,170 @@ Partial Public Class ExpenseDataSet
         Public Property VERI() As String
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.VERIColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.VERIColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.App.Support.EncodedStrings.ReadString(34325), e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.VERIColumn) = value
+                Me(Me.tabledtMasraflar.VERIColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsSECNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.SECColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.SECColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetSECNull()
-            Me(Me._expenseTable.SECColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.SECColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsScIdNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.ScIdColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.ScIdColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetScIdNull()
-            Me(Me._expenseTable.ScIdColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.ScIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsLFrmNrNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.LFrmNrColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.LFrmNrColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetLFrmNrNull()
-            Me(Me._expenseTable.LFrmNrColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.LFrmNrColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsstrLBNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.strLBColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.strLBColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetstrLBNull()
-            Me(Me._expenseTable.strLBColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.strLBColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsIdNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.IdColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.IdColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetIdNull()
-            Me(Me._expenseTable.IdColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.IdColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsUserIdNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.UserIdColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.UserIdColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetUserIdNull()
-            Me(Me._expenseTable.UserIdColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.UserIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsKullaniciNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.KullaniciColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.KullaniciColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetKullaniciNull()
-            Me(Me._expenseTable.KullaniciColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.KullaniciColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsReportIdNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.ReportIdColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.ReportIdColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetReportIdNull()
-            Me(Me._expenseTable.ReportIdColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.ReportIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsFormAdiNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.FormAdiColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.FormAdiColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetFormAdiNull()
-            Me(Me._expenseTable.FormAdiColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.FormAdiColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsOrganizasyonNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.OrganizasyonColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.OrganizasyonColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetOrganizasyonNull()
-            Me(Me._expenseTable.OrganizasyonColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.OrganizasyonColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsKategoriNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.KategoriColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.KategoriColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetKategoriNull()
-            Me(Me._expenseTable.KategoriColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.KategoriColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsCompanyIdNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.CompanyIdColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.CompanyIdColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetCompanyIdNull()
-            Me(Me._expenseTable.CompanyIdColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.CompanyIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsCurrencyTypeNull() As Boolean
-            Return Me.IsNull(Me._expenseTable.CurrencyTypeColumn)
+            Return Me.IsNull(Me.tabledtMasraflar.CurrencyTypeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetCurrencyTypeNull()
-            Me(Me._expenseTable.CurrencyTypeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMasraflar.CurrencyTypeColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

@@ -285,7 +285,7 @@ Partial Public Class ExpenseDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As dtMasraflarDataTable = CType(MyBase.Clone,dtMasraflarDataTable)
-            cln.InitializeColumns
+            cln.InitVars
             Return cln
         End Function
         
@@ -297,7 +297,7 @@ Partial Public Class ExpenseDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitializeColumns()
+        Friend Sub InitVars()
             Me.columnSEC = MyBase.Columns(Global.App.Support.EncodedStrings.ReadString(16720))
             Me.columnScId = MyBase.Columns(Global.App.Support.EncodedStrings.ReadString(17062))
             Me.columnLFrmNr = MyBase.Columns(Global.App.Support.EncodedStrings.ReadString(17097))

@@ -208,13 +208,13 @@ Partial Public Class ExpenseDataSet
     Partial Public Class dtMasraflarRow
         Inherits Global.System.Data.DataRow
         
-        Private _expenseTable As dtMasraflarDataTable
+        Private tabledtMasraflar As dtMasraflarDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._expenseTable = CType(Me.Table,dtMasraflarDataTable)
+            Me.tabledtMasraflar = CType(Me.Table,dtMasraflarDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -222,13 +222,13 @@ Partial Public Class ExpenseDataSet
         Public Property SEC() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.SECColumn),Boolean)
+                    Return CType(Me(Me.tabledtMasraflar.SECColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'SEC' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.SECColumn) = value
+                Me(Me.tabledtMasraflar.SECColumn) = value
             End Set
         End Property
         
@@ -239,11 +239,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsScIdNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.ScIdColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.ScIdColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.ScIdColumn) = value
+                Me(Me.tabledtMasraflar.ScIdColumn) = value
             End Set
         End Property
         
@@ -254,11 +254,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsLFrmNrNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.LFrmNrColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.LFrmNrColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.LFrmNrColumn) = value
+                Me(Me.tabledtMasraflar.LFrmNrColumn) = value
             End Set
         End Property
         
@@ -269,11 +269,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsstrLBNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.strLBColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.strLBColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.strLBColumn) = value
+                Me(Me.tabledtMasraflar.strLBColumn) = value
             End Set
         End Property
         
@@ -282,13 +282,13 @@ Partial Public Class ExpenseDataSet
         Public Property Id() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.IdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.IdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'Id' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.IdColumn) = value
+                Me(Me.tabledtMasraflar.IdColumn) = value
             End Set
         End Property
         
@@ -297,13 +297,13 @@ Partial Public Class ExpenseDataSet
         Public Property UserId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.UserIdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.UserIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'UserId' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.UserIdColumn) = value
+                Me(Me.tabledtMasraflar.UserIdColumn) = value
             End Set
         End Property
         
@@ -312,13 +312,13 @@ Partial Public Class ExpenseDataSet
         Public Property Kullanici() As String
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.KullaniciColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.KullaniciColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'Kullanici' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.KullaniciColumn) = value
+                Me(Me.tabledtMasraflar.KullaniciColumn) = value
             End Set
         End Property
         
@@ -327,13 +327,13 @@ Partial Public Class ExpenseDataSet
         Public Property ReportId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.ReportIdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.ReportIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'ReportId' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.ReportIdColumn) = value
+                Me(Me.tabledtMasraflar.ReportIdColumn) = value
             End Set
         End Property
         
@@ -342,13 +342,13 @@ Partial Public Class ExpenseDataSet
         Public Property FormAdi() As String
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.FormAdiColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.FormAdiColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'FormAdi' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.FormAdiColumn) = value
+                Me(Me.tabledtMasraflar.FormAdiColumn) = value
             End Set
         End Property
         
@@ -357,13 +357,13 @@ Partial Public Class ExpenseDataSet
         Public Property Organizasyon() As String
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.OrganizasyonColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.OrganizasyonColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'Organizasyon' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.OrganizasyonColumn) = value
+                Me(Me.tabledtMasraflar.OrganizasyonColumn) = value
             End Set
         End Property
         
@@ -372,13 +372,13 @@ Partial Public Class ExpenseDataSet
         Public Property Kategori() As String
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.KategoriColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.KategoriColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'Kategori' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.KategoriColumn) = value
+                Me(Me.tabledtMasraflar.KategoriColumn) = value
             End Set
         End Property
         
@@ -387,13 +387,13 @@ Partial Public Class ExpenseDataSet
         Public Property CompanyId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.CompanyIdColumn),Integer)
+                    Return CType(Me(Me.tabledtMasraflar.CompanyIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'CompanyId' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.CompanyIdColumn) = value
+                Me(Me.tabledtMasraflar.CompanyIdColumn) = value
             End Set
         End Property
         
@@ -404,11 +404,11 @@ Partial Public Class ExpenseDataSet
                 If Me.IsCurrencyTypeNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._expenseTable.CurrencyTypeColumn),String)
+                    Return CType(Me(Me.tabledtMasraflar.CurrencyTypeColumn),String)
                 End If
             End Get
             Set
-                Me(Me._expenseTable.CurrencyTypeColumn) = value
+                Me(Me.tabledtMasraflar.CurrencyTypeColumn) = value
             End Set
         End Property
         
@@ -417,13 +417,13 @@ Partial Public Class ExpenseDataSet
         Public Property ExpenseDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me._expenseTable.ExpenseDateColumn),Date)
+                    Return CType(Me(Me.tabledtMasraflar.ExpenseDateColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Bu satırdaki 'ExpenseDate' sütununun değeri boş. Değer atanmamış.", e)
                 End Try
             End Get
             Set
-                Me(Me._expenseTable.ExpenseDateColumn) = value
+                Me(Me.tabledtMasraflar.ExpenseDateColumn) = value
             End Set
         End Property
         

@@ -10,13 +10,13 @@ Partial Public Class ExpenseDataSet
         Public Property MVA() As String
             Get
                 Try 
-                    Return CType(Me(Me._matchTable.MVAColumn),String)
+                    Return CType(Me(Me.tabledtMLEsle.MVAColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error al obtener el valor debido a que era null.", e)
                 End Try
             End Get
             Set
-                Me(Me._matchTable.MVAColumn) = value
+                Me(Me.tabledtMLEsle.MVAColumn) = value
             End Set
         End Property
         
@@ -25,38 +25,38 @@ Partial Public Class ExpenseDataSet
         Public Property LVA() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._matchTable.LVAColumn),Integer)
+                    Return CType(Me(Me.tabledtMLEsle.LVAColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error al obtener el valor debido a que era null.", e)
                 End Try
             End Get
             Set
-                Me(Me._matchTable.LVAColumn) = value
+                Me(Me.tabledtMLEsle.LVAColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsMVANull() As Boolean
-            Return Me.IsNull(Me._matchTable.MVAColumn)
+            Return Me.IsNull(Me.tabledtMLEsle.MVAColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetMVANull()
-            Me(Me._matchTable.MVAColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMLEsle.MVAColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsLVANull() As Boolean
-            Return Me.IsNull(Me._matchTable.LVAColumn)
+            Return Me.IsNull(Me.tabledtMLEsle.LVAColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetLVANull()
-            Me(Me._matchTable.LVAColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtMLEsle.LVAColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -66,13 +66,13 @@ Partial Public Class ExpenseDataSet
     Public Class dtPrjLstRow
         Inherits Global.System.Data.DataRow
         
-        Private _prjLstTable As dtPrjLstDataTable
+        Private tabledtPrjLst As dtPrjLstDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._prjLstTable = CType(Me.Table,dtPrjLstDataTable)
+            Me.tabledtPrjLst = CType(Me.Table,dtPrjLstDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -80,13 +80,13 @@ Partial Public Class ExpenseDataSet
         Public Property SEC() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._prjLstTable.SECColumn),Boolean)
+                    Return CType(Me(Me.tabledtPrjLst.SECColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error al obtener el valor debido a que era null.", e)
                 End Try
             End Get
             Set
-                Me(Me._prjLstTable.SECColumn) = value
+                Me(Me.tabledtPrjLst.SECColumn) = value
             End Set
         End Property
         
@@ -95,13 +95,13 @@ Partial Public Class ExpenseDataSet
         Public Property KOD() As String
             Get
                 Try 
-                    Return CType(Me(Me._prjLstTable.KODColumn),String)
+                    Return CType(Me(Me.tabledtPrjLst.KODColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error al obtener el valor debido a que era null.", e)
                 End Try
             End Get
             Set
-                Me(Me._prjLstTable.KODColumn) = value
+                Me(Me.tabledtPrjLst.KODColumn) = value
             End Set
         End Property
         
@@ -110,50 +110,50 @@ Partial Public Class ExpenseDataSet
         Public Property ACIKLAMA() As String
             Get
                 Try 
-                    Return CType(Me(Me._prjLstTable.ACIKLAMAColumn),String)
+                    Return CType(Me(Me.tabledtPrjLst.ACIKLAMAColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error al obtener el valor debido a que era null.", e)
                 End Try
             End Get
             Set
-                Me(Me._prjLstTable.ACIKLAMAColumn) = value
+                Me(Me.tabledtPrjLst.ACIKLAMAColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsSECNull() As Boolean
-            Return Me.IsNull(Me._prjLstTable.SECColumn)
+            Return Me.IsNull(Me.tabledtPrjLst.SECColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetSECNull()
-            Me(Me._prjLstTable.SECColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtPrjLst.SECColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsKODNull() As Boolean
-            Return Me.IsNull(Me._prjLstTable.KODColumn)
+            Return Me.IsNull(Me.tabledtPrjLst.KODColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetKODNull()
-            Me(Me._prjLstTable.KODColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtPrjLst.KODColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsACIKLAMANull() As Boolean
-            Return Me.IsNull(Me._prjLstTable.ACIKLAMAColumn)
+            Return Me.IsNull(Me.tabledtPrjLst.ACIKLAMAColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetACIKLAMANull()
-            Me(Me._prjLstTable.ACIKLAMAColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtPrjLst.ACIKLAMAColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

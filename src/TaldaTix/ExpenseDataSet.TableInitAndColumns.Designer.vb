@@ -161,7 +161,7 @@ Partial Public Class ExpenseDataSet
             MyBase.New
             Me.TableName = "dtLFtListe"
             Me.BeginInit
-            Me.BuildColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
