@@ -79,8 +79,7 @@ Public Class FrmListe
     Private Sub BtARA_Click(sender As Object, e As EventArgs) Handles BtARA.Click
         MiscHelpers.ShowWaitCursor(Nothing)
         Dim strWhere As String = ""
-        Dim dtresCopy As New DataTable
-        dtresCopy = copy.Clone
+        Dim dtresCopy As DataTable = copy.Clone
 
         Dim aranan As String = ""
         ' Escape the text for a DataTable.Select LIKE: brackets, * and % are wrapped in brackets

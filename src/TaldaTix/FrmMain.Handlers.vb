@@ -22,7 +22,7 @@ Partial Public Class FrmMain
         Dim sMsg As StringBuilder = New StringBuilder("")
         ' This runs on a worker thread, so controls are only touched through Invoke. The link
         ' stays disabled until the export ends, which stops a second export from starting.
-        llbAktarimBildir.Invoke(New CompletionHandler(Sub() llbAktarimBildir.Enabled = False))
+        llbAktarimBildir.Invoke(New MethodInvoker(Sub() llbAktarimBildir.Enabled = False))
         Try
             ' Only rows whose SEC box is ticked are sent, with one request per row built around
             ' its ReportId.
@@ -38,9 +38,9 @@ Partial Public Class FrmMain
 
             ' Once every request has been sent, the bar is set to the operation count from
             ' clsLog.LogStat.
-            pbIslem.Invoke(New CompletionHandler(Sub() pbIslem.Value = clsLog.LogStat.ToplamIslemSayisi))
+            pbIslem.Invoke(New MethodInvoker(Sub() pbIslem.Value = clsLog.LogStat.ToplamIslemSayisi))
 
-            llbAktarimBildir.Invoke(New CompletionHandler(Sub() llbAktarimBildir.Enabled = True))
+            llbAktarimBildir.Invoke(New MethodInvoker(Sub() llbAktarimBildir.Enabled = True))
         Catch ex As Exception
 
             MiscHelpers.ResetCursor()
@@ -52,10 +52,10 @@ Partial Public Class FrmMain
             sMsg.AppendLine("Satır: " & st.GetFrame(0).GetFileLineNumber().ToString)
             sMsg.AppendLine(ex.StackTrace)
             MiscHelpers.ShowMessage(sMsg.ToString, "Hata")
-            pbIslem.Invoke(New CompletionHandler(Sub() pbIslem.Value = clsSistem.MaxPb))
+            pbIslem.Invoke(New MethodInvoker(Sub() pbIslem.Value = clsSistem.MaxPb))
             ' The failure path must also re-enable the link, or the user could not start another
             ' export.
-            llbAktarimBildir.Invoke(New CompletionHandler(Sub() llbAktarimBildir.Enabled = True))
+            llbAktarimBildir.Invoke(New MethodInvoker(Sub() llbAktarimBildir.Enabled = True))
 
         End Try
 

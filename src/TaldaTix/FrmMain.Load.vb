@@ -140,7 +140,7 @@ Partial Public Class FrmMain
             ' Closing reads this thread. If loading fails before this point, it is still Nothing,
             ' and the Try around it in Closing absorbs the resulting exception.
             If AppState.IsSqlMode Then
-                _transferThread = New Threading.Thread(AddressOf AktarMandaToLogo)
+                _transferThread = New Threading.Thread(AddressOf AktarDosyaya)
             Else
                 _transferThread = New Threading.Thread(AddressOf Aktar)
             End If

@@ -11,12 +11,12 @@ Namespace TaldaTix
         Private Async Sub TagOku()
 
             MiscHelpers.ShowWaitCursor(Nothing)
-            BtPrjListele.Invoke(New CompletionHandler(AddressOf DisableListButton))
-            ProjectGrid.Invoke(New CompletionHandler(AddressOf FitProjectGridColumns))
-            ProjectGrid.Invoke(New CompletionHandler(AddressOf UnbindProjectGrid))
+            BtPrjListele.Invoke(New MethodInvoker(AddressOf DisableListButton))
+            ProjectGrid.Invoke(New MethodInvoker(AddressOf FitProjectGridColumns))
+            ProjectGrid.Invoke(New MethodInvoker(AddressOf UnbindProjectGrid))
             Dim sExp As String = ""
             ' The key is read on the UI thread before it is sent as the ApiKey header.
-            txtApiKey.Invoke(New CompletionHandler(Sub()
+            txtApiKey.Invoke(New MethodInvoker(Sub()
                                                        sExp = txtApiKey.Text
                                                    End Sub))
 
@@ -25,7 +25,7 @@ Namespace TaldaTix
             Dim client = New RestClient(options)
             Dim request As RestRequest
             Dim sData As New StringBuilder("")
-            ProjectGrid.Invoke(New CompletionHandler(AddressOf ClearProjectGrid))
+            ProjectGrid.Invoke(New MethodInvoker(AddressOf ClearProjectGrid))
 
 
             Try
@@ -47,7 +47,7 @@ Namespace TaldaTix
                     sData.AppendLine(r.ResponseStatus.ToString)
                     sData.AppendLine(r.StatusDescription)
                     sData.AppendLine(r.Content)
-                    BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
+                    BtPrjListele.Invoke(New MethodInvoker(AddressOf EnableListButton))
                     MiscHelpers.ResetCursor()
                     MiscHelpers.ShowMessage(sData.ToString, Application.ProductName)
                     Exit Try
@@ -55,7 +55,7 @@ Namespace TaldaTix
                 ' An empty body is reported as no projects rather than parsed.
                 If r.Content = "" Then
 
-                    BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
+                    BtPrjListele.Invoke(New MethodInvoker(AddressOf EnableListButton))
                     MiscHelpers.ResetCursor()
                     MiscHelpers.ShowMessage("Proje Bulunamadı!", Application.ProductName)
                     Exit Try
@@ -109,12 +109,12 @@ Namespace TaldaTix
                         _projectListTable.AdddtPrjLstRow(rn)
                     End If
                 Next
-                ProjectGrid.Invoke(New CompletionHandler(AddressOf BindProjectGrid))
+                ProjectGrid.Invoke(New MethodInvoker(AddressOf BindProjectGrid))
                 MiscHelpers.ResetCursor()
-                BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
+                BtPrjListele.Invoke(New MethodInvoker(AddressOf EnableListButton))
             Catch ex As Exception
                 MiscHelpers.ResetCursor()
-                BtPrjListele.Invoke(New CompletionHandler(AddressOf EnableListButton))
+                BtPrjListele.Invoke(New MethodInvoker(AddressOf EnableListButton))
                 sData.Clear()
                 sData.AppendLine(ex.Message)
                 If Not IsNothing(ex.InnerException) Then

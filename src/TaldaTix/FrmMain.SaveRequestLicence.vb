@@ -224,7 +224,7 @@ Partial Public Class FrmMain
 
             ' Invoke blocks until the UI thread has run the lambda, so sXAuthrztn is filled before
             ' the header is added.
-            txtApiKey.Invoke(New CompletionHandler(Sub() sXAuthrztn = txtApiKey.Text))
+            txtApiKey.Invoke(New MethodInvoker(Sub() sXAuthrztn = txtApiKey.Text))
             Dim sRestURL As String = EncodedStrings.ReadString(8969) + LnkIn
 
             Dim CookieJar As New CookieContainer
@@ -328,10 +328,10 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub UpdateProgressLabel(ByVal sDesc As String)
 
-        Me.Invoke(New CompletionHandler(AddressOf ShowBusyLabel))
-        lbPBYaz.Invoke(New CompletionHandler(AddressOf RefreshLabel))
-        lbPBYaz.Invoke(New CompletionHandler(Sub() lbPBYaz.Text = sDesc))
-        lbPBYaz.Invoke(New CompletionHandler(AddressOf RefreshProgressBar))
+        Me.Invoke(New MethodInvoker(AddressOf ShowBusyLabel))
+        lbPBYaz.Invoke(New MethodInvoker(AddressOf RefreshLabel))
+        lbPBYaz.Invoke(New MethodInvoker(Sub() lbPBYaz.Text = sDesc))
+        lbPBYaz.Invoke(New MethodInvoker(AddressOf RefreshProgressBar))
 
 
     End Sub
@@ -342,7 +342,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub CheckLicense(ByVal sender As Object, ByVal e As EventArgs) Handles BtOku.Click
 
-        BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = False))
+        BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = False))
 
         Try
             Dim wsLS As New wsLisans.LisansKontrolClient
@@ -358,7 +358,7 @@ Partial Public Class FrmMain
 
                 wsLS.Close()
 
-                BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = True))
+                BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = True))
 
 
                 Return
@@ -370,7 +370,7 @@ Partial Public Class FrmMain
         Catch ex As Exception
             MiscHelpers.ShowMessage(ex.Message, EncodedStrings.ReadString(2286))
 
-            BtOku.Invoke(New CompletionHandler(Sub() BtOku.Visible = True))
+            BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = True))
 
 
             Return

@@ -22,7 +22,7 @@ Partial Public Class FrmMain
             Case Else
                 Exit Sub
         End Select
-        ProjectGrid.Invoke(New CompletionHandler(AddressOf SelectAllProjects))
+        ProjectGrid.Invoke(New MethodInvoker(AddressOf SelectAllProjects))
     End Sub
 
 
@@ -31,7 +31,7 @@ Partial Public Class FrmMain
         pbIslem.Visible = True
         ' The flag picks which transfer routine the new thread runs.
         If AppState.IsSqlMode Then
-            _transferThread = New Threading.Thread(AddressOf AktarMandaToLogo)
+            _transferThread = New Threading.Thread(AddressOf AktarDosyaya)
         Else
             _transferThread = New Threading.Thread(AddressOf Aktar)
         End If

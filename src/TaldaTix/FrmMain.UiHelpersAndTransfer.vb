@@ -4,11 +4,6 @@ Namespace TaldaTix
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' What every Invoke of the worker threads runs on the UI thread.
-    ''' </summary>
-    Delegate Sub CompletionHandler()
-
     Private Sub ShowBusyLabel()
         lbPBYaz.Visible = True
     End Sub
@@ -65,7 +60,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Writes the ticked expenses as an import file in the export folder.
     ''' </summary>
-    Private Sub AktarMandaToLogo()
+    Private Sub AktarDosyaya()
         RunTransfer(Sub(headers) ReportUtilities.WriteReport(headers, IO.Path.Combine(AppState.ExportFolder, "Masraf_" & Now.ToString("yyyyMMddHHmmss") & ".xml")))
     End Sub
 
@@ -98,7 +93,7 @@ Partial Public Class FrmMain
             sb.AppendLine(ex.StackTrace)
             MiscHelpers.ShowMessage(sb.ToString, EncodedStrings.ReadString(2286))
         End Try
-        pbIslem.Invoke(New CompletionHandler(Sub() pbIslem.Visible = False))
+        pbIslem.Invoke(New MethodInvoker(Sub() pbIslem.Visible = False))
     End Sub
 
 End Class
