@@ -80,7 +80,7 @@ Public Class MainWindowTests
             AppState.Fields = Nothing
             MiscHelpers.ShowDataTableDialog("Liste", list.Copy(), True, Main)
             Assert.Equal(2, found)
-            Assert.True(AppState.ListLoaded)
+            Assert.True(AppState.RowPicked)
             Assert.Equal({"32" & k, "Satıcılar"}, AppState.Fields)
         Next
     End Sub
@@ -123,7 +123,7 @@ Public Class MainWindowTests
         row.Cells(0).Value = "12"
         Invoke(Main, "OnEslemeCellContentClick", Main.DgvEsleme, New DataGridViewCellEventArgs(2, 0))
         Assert.Contains("initialization string", Messages.Last())
-        Assert.False(AppState.ListLoaded)
+        Assert.False(AppState.RowPicked)
         Assert.Equal("", row.Cells(16).Value)
     End Sub
 End Class

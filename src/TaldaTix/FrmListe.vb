@@ -12,8 +12,8 @@ Public Class FrmListe
 
     Private Sub FrmListe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Stays False unless a row is chosen, so closing with Escape reads as a cancel.
-        AppState.ListLoaded = False
-        If AppState.KeepOpen = True Then
+        AppState.RowPicked = False
+        If AppState.ShowFirstColumn = True Then
             DgvListe.Columns(0).Visible = True
         Else
             DgvListe.Columns(0).Visible = False
@@ -23,8 +23,8 @@ Public Class FrmListe
         copy = TryCast(DgvListe.DataSource, DataTable)
         DgvListe.DataSource = copy
 
-        If IsArray(AppState.ColumnWidths) Then
-            For Each say As String In AppState.ColumnWidths
+        If IsArray(AppState.HiddenColumns) Then
+            For Each say As String In AppState.HiddenColumns
                 Dim Si As Integer = CInt(Val(say))
                 DgvListe.Columns(Si).Visible = False
             Next
@@ -56,7 +56,7 @@ Public Class FrmListe
                 End If
             Next
 
-            AppState.ListLoaded = True
+            AppState.RowPicked = True
             Me.Close()
         End If
     End Sub

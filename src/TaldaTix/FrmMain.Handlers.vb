@@ -146,8 +146,8 @@ Partial Public Class FrmMain
         Dim dt As TaldaTix.wsLisans.dsEB.dtMTLLstDataTable = wsLisans.MTLlst(MiscHelpers.EncodeText(EncodedStrings.ReadString(16745)))
         MiscHelpers.ShowDataTableDialog("Kullanıcıya ait Microsoft API KeyLer", dt, True, Me, "", True)
 
-        ' The text box changes only when AppState.ListLoaded is set after the dialog.
-        If AppState.ListLoaded Then
+        ' The text box changes only when AppState.RowPicked is set after the dialog.
+        If AppState.RowPicked Then
             txtApiKey.Text = AppState.Fields(0)
         End If
     End Sub

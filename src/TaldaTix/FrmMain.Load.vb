@@ -216,7 +216,7 @@ Partial Public Class FrmMain
     ''' Blanks the same cells that stored fields fill when a mapping is loaded, so new rows start in
     ''' the same shape. Cell 17 is not set here.
     ''' </summary>
-    Private Sub DgvEsleme_RowsAdded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DgvEsleme.DefaultValuesNeeded
+    Private Sub DgvEsleme_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DgvEsleme.DefaultValuesNeeded
         e.Row.Cells(1).Value = ""
         e.Row.Cells(3).Value = ""
         e.Row.Cells(5).Value = ""

@@ -35,9 +35,9 @@ Partial Public Class FrmMain
                         Else
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(5990))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(6228), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(6245), "")
-                            ' When the list is not loaded, the target cells are cleared so no
+                            ' When no row is picked, the target cells are cleared so no
                             ' earlier code is left in the row.
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(1).Value = AppState.Fields(1)
                                 ' An empty Fields(3) leaves column 16 empty instead of wrapped
                                 ' text. Column 16 is read back later when column 15 builds its
@@ -65,7 +65,7 @@ Partial Public Class FrmMain
                             ' leading digits gives "0".
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(6312) & Val(DgvEsleme.Rows(rowIndex).Cells(1).Value).ToString & EncodedStrings.ReadString(6558))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(6583), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(6600), "")
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(3).Value = AppState.Fields(1)
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(3).Value = ""
@@ -81,7 +81,7 @@ Partial Public Class FrmMain
                             ' whether the picker opens.
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(6660) & Val(DgvEsleme.Rows(rowIndex).Cells(1).Value).ToString & EncodedStrings.ReadString(6558))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(6850), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(6867), "")
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(5).Value = AppState.Fields(1)
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(5).Value = ""
@@ -95,7 +95,7 @@ Partial Public Class FrmMain
                         Else
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(6919) & Val(DgvEsleme.Rows(rowIndex).Cells(1).Value).ToString & EncodedStrings.ReadString(6558))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(7105), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(6867), "")
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(7).Value = AppState.Fields(1)
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(7).Value = ""
@@ -112,7 +112,7 @@ Partial Public Class FrmMain
                             AppState.FirmNumber = Format(Val(DgvEsleme.Rows(rowIndex).Cells(1).Value), EncodedStrings.ReadString(7122))
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7129) & AppState.FirmNumber & EncodedStrings.ReadString(7250))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(7349), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(6867), "")
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(9).Value = AppState.Fields(1)
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(9).Value = ""
@@ -128,7 +128,7 @@ Partial Public Class FrmMain
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7364) & AppState.FirmNumber & EncodedStrings.ReadString(7500))
                             AppState.QueryBuilder.AppendLine(EncodedStrings.ReadString(7613))
                             MiscHelpers.ShowListDialog(EncodedStrings.ReadString(7640), AppState.QueryBuilder, True, Me, EncodedStrings.ReadString(7655), "")
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(11).Value = AppState.Fields(1)
                             Else
                                 DgvEsleme.Rows(rowIndex).Cells(11).Value = ""
@@ -157,7 +157,7 @@ Partial Public Class FrmMain
 
                             ' Columns 13 and 14 are always written or cleared together, so a row
                             ' never keeps one without the other.
-                            If AppState.ListLoaded = True Then
+                            If AppState.RowPicked = True Then
                                 DgvEsleme.Rows(rowIndex).Cells(13).Value = AppState.Fields(1)
                                 DgvEsleme.Rows(rowIndex).Cells(14).Value = AppState.Fields(3)
                             Else

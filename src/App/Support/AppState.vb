@@ -14,7 +14,7 @@ Module AppState
     Public Reader As SqlDataReader
     Public FirmNumber As String
     Public PeriodNumber As String
-    Public ColumnWidths() As String
+    Public HiddenColumns() As String
     Public Fields() As String
     Public IsTestMode As Boolean = False
     Public BaseDirectory As String = AppDomain.CurrentDomain.BaseDirectory
@@ -31,8 +31,8 @@ Module AppState
     Public DatabaseName As String = ""
     Public IsUpdating As Boolean = False
     Public IsModified As Boolean = False
-    Public ListLoaded As Boolean = False
-    Public KeepOpen As Boolean = False
+    Public RowPicked As Boolean = False
+    Public ShowFirstColumn As Boolean = False
     Public UserName As String = ""
     ''' <summary>
     ''' Built from the assembly name and placed inside the connection string by the query helpers.

@@ -119,7 +119,7 @@ Module MiscHelpers
     End Sub
 
     Public Sub ShowListDialog(cBaslik As String, cQuery As StringBuilder, cTamEkran As Boolean, cIliskilendirmeForm As System.Windows.Forms.Form,
-                              Optional cColumnSizes As String = "", Optional cGridColSText As String = "")
+                              Optional cColumnSizes As String = "", Optional cHiddenColumns As String = "")
         Dim dt As New DataTable()
         If cTamEkran = True Then
             frmGenelGoster.ControlBox = True
@@ -131,24 +131,24 @@ Module MiscHelpers
         If Reader Is Nothing Then
             Exit Sub
         End If
-        ' With no rows the dialog is not shown and ListLoaded is set False. This method never sets
+        ' With no rows the dialog is not shown and RowPicked is set False. This method never sets
         ' it True.
         If Reader.HasRows = False Then
             Reader.Close()
             ShowMessage(EncodedStrings.ReadString(29282), EncodedStrings.ReadString(2620))
-            ListLoaded = False
+            RowPicked = False
             Exit Sub
         End If
         dt.Load(Reader)
         ' Clearing the source first makes the grid rebuild its columns from the new table.
         frmGenelGoster.DgvListe.DataSource = Nothing
         frmGenelGoster.DgvListe.DataSource = dt
-        If Not cGridColSText = "" Then
+        If Not cHiddenColumns = "" Then
             ' Kept in shared state. It is cleared when empty so values from an earlier call don't
             ' carry over.
-            ColumnWidths = cGridColSText.Split(",")
+            HiddenColumns = cHiddenColumns.Split(",")
         Else
-            ColumnWidths = Nothing
+            HiddenColumns = Nothing
         End If
         Reader.Close()
         Dim Sizes As String() = cColumnSizes.Split(",")
@@ -167,7 +167,7 @@ Module MiscHelpers
         frmGenelGoster.ShowDialog(cIliskilendirmeForm)
     End Sub
 
-    Public Sub ShowDataTableDialog(cBaslik As String, dt As DataTable, cTamEkran As Boolean, cIliskilendirmeForm As System.Windows.Forms.Form, Optional cGridColSText As String = "", Optional IntimeUpdate As Boolean = False)
+    Public Sub ShowDataTableDialog(cBaslik As String, dt As DataTable, cTamEkran As Boolean, cIliskilendirmeForm As System.Windows.Forms.Form, Optional cHiddenColumns As String = "", Optional cShowFirstColumn As Boolean = False)
         If cTamEkran = True Then
             frmGenelGoster.ControlBox = True
         Else
@@ -176,11 +176,11 @@ Module MiscHelpers
         frmGenelGoster.DgvListe.DataSource = Nothing
         frmGenelGoster.DgvListe.DataSource = dt
         ' Shared flag; it keeps whatever this call sets until the next call.
-        KeepOpen = IntimeUpdate
-        If Not cGridColSText = "" Then
-            ColumnWidths = cGridColSText.Split(",")
+        ShowFirstColumn = cShowFirstColumn
+        If Not cHiddenColumns = "" Then
+            HiddenColumns = cHiddenColumns.Split(",")
         Else
-            ColumnWidths = Nothing
+            HiddenColumns = Nothing
         End If
         frmGenelGoster.TxtAra.Text = ""
         frmGenelGoster.Text = cBaslik
