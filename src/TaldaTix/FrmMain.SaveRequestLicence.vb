@@ -342,7 +342,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub CheckLicense(ByVal sender As Object, ByVal e As EventArgs) Handles BtOku.Click
 
-        BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = False))
+        Dim eTmp As Object = BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = False))
 
         Try
             Dim wsLS As New wsLisans.LisansKontrolClient
@@ -358,7 +358,7 @@ Partial Public Class FrmMain
 
                 wsLS.Close()
 
-                BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = True))
+                Dim eTmp2 As Object = BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = True))
 
 
                 Return
@@ -370,7 +370,7 @@ Partial Public Class FrmMain
         Catch ex As Exception
             MiscHelpers.ShowMessage(ex.Message, EncodedStrings.ReadString(2286))
 
-            BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = True))
+            Dim eTmp2 As Object = BtOku.Invoke(New MethodInvoker(Sub() BtOku.Visible = True))
 
 
             Return
